@@ -1,0 +1,57 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents InfoWndTopTxt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents InfoWndLeftTxt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ColorDialog As System.Windows.Forms.ColorDialog
+    Friend WithEvents StaffrollSettingField As System.Windows.Forms.GroupBox
+    Friend WithEvents StaffrollPrevBtn As System.Windows.Forms.Button
+    Friend WithEvents SR_FormFeedInsBtn As System.Windows.Forms.Button
+    Friend WithEvents SaveProjectFileDialog As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents OpenProjectFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents ビルドBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ビルド開始UToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents デバッグDToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents デバッグ開始SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ビルド開始UToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents デバッグ開始SToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents T_DummyField2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Voice_VolControlField As System.Windows.Forms.GroupBox
+    Friend WithEvents T_PlusLabel3 As System.Windows.Forms.Label
+    Friend WithEvents T_MinusLabel3 As System.Windows.Forms.Label
+    Friend WithEvents Voice_VolControl As System.Windows.Forms.TrackBar
+    Friend WithEvents ScreenSettingField As System.Windows.Forms.GroupBox
+    Friend WithEvents ScreenSizeField As System.Windows.Forms.GroupBox
+    Friend WithEvents ScreenSize2 As System.Windows.Forms.RadioButton
+    Friend WithEvents ScreenSize1 As System.Windows.Forms.RadioButton
+    Friend WithEvents ScreenRatioField As System.Windows.Forms.GroupBox
+    Friend WithEvents ScreenRatio2 As System.Windows.Forms.RadioButton
+    Friend WithEvents ScreenRatio1 As System.Windows.Forms.RadioButton
+    Friend WithEvents VoiceOptCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents CS_ImgFieldPanel As System.Windows.Forms.Panel
+    Friend WithEvents CS_ImagePanel As System.Windows.Forms.Panel
+    Friend WithEvents InfoWndPic As System.Windows.Forms.PictureBox
+    Friend WithEvents CharInfoPic As System.Windows.Forms.PictureBox
+    Friend WithEvents Char3SelectBtnPic As System.Windows.Forms.PictureBox
+    Friend WithEvents Char2SelectBtnPic As System.Windows.Forms.PictureBox
+    Friend WithEvents Char1SelectBtnPic As System.Windows.Forms.PictureBox
+    Friend WithEvents SelectBgPic As System.Windows.Forms.PictureBox
+    Friend WithEvents GO_ImgFieldPanel As System.Windows.Forms.Panel
+    Friend WithEvents GO_ImagePanel As System.Windows.Forms.Panel
+    Friend WithEvents GameOverPic As System.Windows.Forms.PictureBox
+    Friend WithEvents T_ImgFieldPanel As System.Windows.Forms.Panel
+    Friend WithEvents T_ImagePanel As System.Windows.Forms.Panel
+    Friend WithEvents ExitBtnPic As System.Windows.Forms.PictureBox
+    Friend WithEvents StartBtnPic As System.Windows.Forms.PictureBox
+    Friend WithEvents TittlePic As System.Windows.Forms.PictureBox
+    Friend WithEvents IW_BgColorOptCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents InfoVoiceField As System.Windows.Forms.GroupBox
+    Friend WithEvents Char3InfoVoiceSetBtn As System.Windows.Forms.Button
+    Friend WithEvents Char3InfoVoiceTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Char3InfoVoiceLabel As System.Windows.Forms.Label
+    Friend WithEvents Char2InfoVoiceSetBtn As System.Windows.Forms.Button
+    Friend WithEvents Char2InfoVoiceTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Char2InfoVoiceLabel As System.Windows.Forms.Label
+    Friend WithEvents Char1InfoVoiceSetBtn As System.Windows.Forms.Button
+End Class
