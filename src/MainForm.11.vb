@@ -343,7 +343,7 @@ Partial Public Class MainForm
         CryptFol = System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData) & "\Maketype_dt"
 
         '暗号化
-        Encryption(TempFol & "\AppSetting.dat", CryptFol, "AppSetting.dat", CryptoKey, False)
+        Crypto.Encryption(TempFol & "\AppSetting.dat", CryptFol, "AppSetting.dat", CryptoKey, False)
 
         '//テンポラリーフォルダ内のアプリケーション設定を消去する
         My.Computer.FileSystem.DeleteFile(TempFol & "\AppSetting.dat")

@@ -212,7 +212,7 @@ Partial Public Class MainForm
         End If
 
         ' Runs on every path, including the "Nothing" one, after the box size has been set.
-        Call LoadPicture(CountDownPic, FilePath, True)
+        Call PictureDraw.LoadPicture(CountDownPic, FilePath, True)
     End Sub
 
     ''' <summary>

@@ -65,7 +65,7 @@ Partial Public Class MainForm
 
             ' This is the script text of the event selected in EventList. The label blocks are cut
             ' and rejoined in this string and then stored back.
-            EventStory = ps.EventScript(CharIndex).Item(EventList(CharIndex).SelectedIndex)
+            EventStory = ps.EventScript(CharIndex)(EventList(CharIndex).SelectedIndex)
 
             '現在の位置情報を記憶
             Dim SearchPoint As Integer
@@ -115,7 +115,7 @@ Partial Public Class MainForm
             ' block.
             EventStory = FirstView & View & EventStory
 
-            ps.EventScript(CharIndex).Item(EventList(CharIndex).SelectedIndex) = EventStory
+            ps.EventScript(CharIndex)(EventList(CharIndex).SelectedIndex) = EventStory
 
 
             SelectedLabelIndex(CharIndex) = -1
@@ -874,7 +874,7 @@ Partial Public Class MainForm
         Dim RouteString As String
         Dim RouteFlag As Boolean
 
-        RouteString = ps.RouteSetting(CharIndex).Item(EventList(CharIndex).SelectedIndex)
+        RouteString = ps.RouteSetting(CharIndex)(EventList(CharIndex).SelectedIndex)
 
         RouteFlag = False
 
@@ -936,5 +936,8 @@ Partial Public Class MainForm
 
     '#End Region
 
+
+    Private Sub SetMsgReSettingScript(ByVal CharIndex As Short, ByVal EventCode As String, ByVal LineNo As Integer, ByVal eMode As Short)
+    End Sub
 
 End Class

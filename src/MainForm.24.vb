@@ -527,4 +527,10 @@ Partial Public Class MainForm
     End Function
 #End Region
 
+    Public Sub ProjectDataResetting()
+    End Sub
+
+    Private Sub ResetToTrialMode()
+    End Sub
+
 End Class
