@@ -9,6 +9,7 @@ Public Module Ui
     Private Marshal As Control
     Private WithEvents Watcher As System.Windows.Forms.Timer
     Private ReadOnly Ready As New ManualResetEvent(False)
+    Private ReadOnly Answering As New HashSet(Of Form)
 
     ''' <summary>A test's answer to a modal form; True when it handled the form.</summary>
     Public DialogAnswer As Func(Of Form, Boolean)
@@ -16,6 +17,8 @@ Public Module Ui
     Public MessageAnswer As DialogResult = DialogResult.OK
     ''' <summary>The texts of the message boxes shown, in order.</summary>
     Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The texts of the message boxes shown while the program started.</summary>
+    Public ReadOnly StartMessages As New List(Of String)
     ''' <summary>Exceptions that the message loop caught while a test's action ran.</summary>
     Public ReadOnly Errors As New List(Of Exception)
 
@@ -58,7 +61,25 @@ Public Module Ui
     Public Function StartProgram() As MainForm
         Return Run(Function()
                        Dim f As MainForm = Maketype_dt.My.MyProject.Forms.MainForm
-                       If Not f.Visible Then f.Show()
+                       If Not f.Visible Then
+                           ' A made-up key, refused; then Cancel, so the program starts in trial mode.
+                           Dim answer As Func(Of Form, Boolean) = DialogAnswer
+                           DialogAnswer = Function(d)
+                                              Dim a = TryCast(d, ActivationForm)
+                                              If a Is Nothing Then Return answer IsNot Nothing AndAlso answer(d)
+                                              a.LicenseKeyTxt.Text = "ABCD-EFGH-1234"
+                                              a.OkBtn.PerformClick()
+                                              a.CancelBtn.PerformClick()
+                                              Return True
+                                          End Function
+                           Messages.Clear()
+                           Try
+                               f.Show()
+                           Finally
+                               DialogAnswer = answer
+                           End Try
+                           StartMessages.AddRange(Messages)
+                       End If
                        Return f
                    End Function)
     End Function
@@ -92,13 +113,24 @@ Public Module Ui
 
     Private Sub Watcher_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Watcher.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not f.Visible OrElse Not f.Modal Then Continue For
-            If f.GetType().Name = "MessageBoxForm" Then
-                Messages.Add(MessageText(f))
-                f.DialogResult = MessageAnswer
-            ElseIf DialogAnswer Is Nothing OrElse Not DialogAnswer(f) Then
-                f.Close()
-            End If
+            ' A form whose answer is still running (a message box it opened, say) is skipped.
+            If Not f.Visible OrElse Not f.Modal OrElse Answering.Contains(f) Then Continue For
+            Answering.Add(f)
+            ' Answered from a posted call, not inside Tick: Mono's timer does not tick again
+            ' while its handler runs, and an answer may open a message box that needs one.
+            Dim d As Form = f
+            Marshal.BeginInvoke(New MethodInvoker(Sub()
+                                                      Try
+                                                          If d.GetType().Name = "MessageBoxForm" Then
+                                                              Messages.Add(MessageText(d))
+                                                              d.DialogResult = MessageAnswer
+                                                          ElseIf DialogAnswer Is Nothing OrElse Not DialogAnswer(d) Then
+                                                              d.Close()
+                                                          End If
+                                                      Finally
+                                                          Answering.Remove(d)
+                                                      End Try
+                                                  End Sub))
         Next
     End Sub
 End Module
