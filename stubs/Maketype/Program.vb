@@ -5,7 +5,9 @@
 ''' </summary>
 Module Program
     Function Main() As Integer
-        Dim gameFolder As String = System.AppDomain.CurrentDomain.BaseDirectory
+        ' The editor starts it by a path with backslashes, which Mono keeps in the location.
+        Dim exePath As String = System.Reflection.Assembly.GetEntryAssembly().Location
+        Dim gameFolder As String = System.IO.Path.GetDirectoryName(exePath.Replace("\"c, System.IO.Path.DirectorySeparatorChar))
         System.Console.WriteLine("Maketype (stand-in player): " & gameFolder)
         Dim dataFolder As String = System.IO.Path.Combine(gameFolder, "Data")
         If Not System.IO.Directory.Exists(dataFolder) Then
