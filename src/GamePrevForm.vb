@@ -558,6 +558,56 @@ Public Class GamePrevForm
         p.Size = New Size(Width, Height)
         p.Location = New Point(Left, Top)
     End Sub
+
+    'プレビューフォームのコントロールのサイズと位置の設定
+    Private Sub SetGamePrevFormCtrlProperty()
+        ' The preview is the game screen at its real size. Its windows, face frame and life
+        ' display take the sizes and places of the battle tab's MC_ controls, which MainForm has
+        ' laid out for ps's screen size and its ScreenScale (SetGameFormCtrlProperty).
+        Me.ClientSize = New Size(ps.Resol_Width, ps.Resol_Height)
+        '画面と画面保持用のピクチャーボックス
+        For Each p As PictureBox In New PictureBox() {MainPic, TempMainPic, BackupMainPic, QuakeBgPic, WinPic, LosePic, GameOverPic}
+            SetPictureBoxProperty(p, ps.Resol_Width, ps.Resol_Height, 0, 0)
+        Next
+        With MainForm
+            'インプットワンドウ（表示エフェクトはこのサイズと座標まで広がる）
+            InputWnd_Size = .MC_InputWndPic.Size
+            InputWnd_Point = .MC_InputWndPic.Location
+            SetPictureBoxProperty(InputWndPic, InputWnd_Size.Width, InputWnd_Size.Height, InputWnd_Point.X, InputWnd_Point.Y)
+            'メッセージウィンドウ
+            SetPictureBoxProperty(MsgWndPic, .MC_MsgWndPic.Width, .MC_MsgWndPic.Height, .MC_MsgWndPic.Left, .MC_MsgWndPic.Top)
+            'フェイス画像と成功・失敗・保持用のフェイス画像
+            For Each p As PictureBox In New PictureBox() {FacePic, BackupFacePic, WinFacePic, LoseFacePic}
+                SetPictureBoxProperty(p, .MC_FacePic.Width, .MC_FacePic.Height, .MC_FacePic.Left, .MC_FacePic.Top)
+            Next
+            ' Gauges fill their background box as on the battle tab; their width is
+            ' LifeGauge_Size.Width times the life ratio, and the name plates are as wide.
+            LifeGauge_Size = .MC_C_LifeGaugeBgPic.Size
+            SetPictureBoxProperty(C_LifeGaugeBgPic, LifeGauge_Size.Width, LifeGauge_Size.Height, .MC_C_LifeGaugeBgPic.Left, .MC_C_LifeGaugeBgPic.Top)
+            SetPictureBoxProperty(C_LifeGaugePic, LifeGauge_Size.Width, LifeGauge_Size.Height, 0, 0)
+            If ps.P_LifeMode = 0 Then
+                SetPictureBoxProperty(P_LifeGaugeBgPic, LifeGauge_Size.Width, LifeGauge_Size.Height, .MC_P_LifeGaugeBgPic.Left, .MC_P_LifeGaugeBgPic.Top)
+                SetPictureBoxProperty(P_LifeGaugePic, LifeGauge_Size.Width, LifeGauge_Size.Height, 0, 0)
+                SetPictureBoxProperty(P_NamePic, .MC_P_NamePic.Width, .MC_P_NamePic.Height, .MC_P_NamePic.Left, .MC_P_NamePic.Top)
+                SetPictureBoxProperty(C_NamePic, .MC_C_NamePic.Width, .MC_C_NamePic.Height, .MC_C_NamePic.Left, .MC_C_NamePic.Top)
+            Else
+                'ライフアイコンとライフ数
+                For i As Integer = 0 To P_LifePic.Length - 1
+                    SetPictureBoxProperty(P_LifePic(i), .MC_LifePic(i).Width, .MC_LifePic(i).Height, .MC_LifePic(i).Left, .MC_LifePic(i).Top)
+                Next
+                SetPictureBoxProperty(LifeCountPic, .MC_LifeCountPic.Width, .MC_LifeCountPic.Height, .MC_LifeCountPic.Left, .MC_LifeCountPic.Top)
+            End If
+        End With
+        ' Stand pictures share one size and stand on the bottom edge: centre, left edge, right
+        ' edge.
+        With ps.StandImg_Size
+            SetPictureBoxProperty(CenterStandPic, .Width, .Height, CInt(ps.Resol_Width / 2 - .Width / 2), ps.Resol_Height - .Height)
+            SetPictureBoxProperty(LeftStandPic, .Width, .Height, 0, ps.Resol_Height - .Height)
+            SetPictureBoxProperty(RightStandPic, .Width, .Height, ps.Resol_Width - .Width, ps.Resol_Height - .Height)
+        End With
+        'カウントダウン画像のサイズ
+        CountDownPic.Size = ps.CountDownImg_Size
+    End Sub
     '----------------------------------------------------------------------------------------------------------------
 
     'インプットワンドウで使用する問題データを取得する処理
@@ -863,6 +913,104 @@ Public Class GamePrevForm
     Private Sub DrawShadowText(ByVal g As Graphics, ByVal s As String, ByVal fnt As Font, ByVal DrawPoint As Point, ByVal ShadowOpt As Boolean, ByVal ShadowColor As Color)
         If ShadowOpt = True Then TextRenderer.DrawText(g, s, fnt, DrawPoint, ShadowColor, TextFormatFlags.NoPrefix)
     End Sub
+
+    'ゲーム開始時の設定
+    Private Sub GameStartSetting()
+        ' Starts the round: both lives full with their gauges, names or icons shown, the
+        ' character's BGM, and the input window opening from its centre. IPW_EffectTimer then
+        ' runs the countdown and the first question.
+        If EventFlag = True Then
+            ' The screen saved before the opening comes back, with any standard graphics that the
+            ' opening set.
+            ImageCopy(BackupMainPic, MainPic)
+            If ps.FacePic_UnEnabled = False Then ImageCopy(BackupFacePic, FacePic)
+        End If
+        md_MsgWnd.DrawMsgStr("") '会話メッセージクリア
+        ms.Voice_Stop()
+        'ライフの設定
+        P_LifeValue = ps.P_Life
+        C_LifeValue = ps.C_Life(CharIndex)
+        C_LifeGaugePic.Width = LifeGauge_Size.Width
+        If ps.P_LifeMode = 0 Then
+            P_LifeGaugePic.Left = 0
+            P_LifeGaugePic.Width = LifeGauge_Size.Width
+            DrawStrPic(P_NamePic, ps.P_Name)
+            DrawStrPic(C_NamePic, ps.C_Name(CharIndex))
+        ElseIf ps.P_LifeOpt = 0 Then
+            DrawStrPic(LifeCountPic, "×" & CStr(P_LifeValue))
+        End If
+        LifeControlDraw(True) 'ライフコントロール表示
+        ms.BGM_Play(ps.MainBGM(CharIndex), True) 'BGM再生
+        'インプットワンドウを枠だけにして幅0から表示エフェクトを開始
+        LimitBarPic.Visible = False
+        InputWndPic.Image = New Bitmap(InputWnd_Size.Width, InputWnd_Size.Height)
+        Dim g As Graphics = Graphics.FromImage(InputWndPic.Image)
+        g.DrawImage(MainForm.IPW_FramePic.Image, 0, 0, InputWnd_Size.Width, InputWnd_Size.Height)
+        g.Dispose()
+        MW_Effect_Width = 0
+        MW_Effect_Left = CInt(InputWnd_Point.X + InputWnd_Size.Width / 2)
+        SetPictureBoxProperty(InputWndPic, MW_Effect_Width, InputWnd_Size.Height, MW_Effect_Left, InputWnd_Point.Y)
+        InputWndPic.Visible = True
+        IPW_EffectTimer.Enabled = True
+    End Sub
+
+    'インプットワンドウに表示する問題の設定
+    Private Function InputWndSetting() As Boolean
+        ' Takes question RndInt(QuestionNo) and lays out its kana, question and roman lines as
+        ' MainForm.DrawInputWndStr lays out the sample, with the limit bar under the roman line.
+        ' Returns True when the question cannot be typed: it has no roman text, or the roman text
+        ' is not narrower than the window less both margins (it cannot be cut like the others).
+        Dim KanaSize, QuestionSize, DrawSize, ProposedSize As Size
+        Dim HeightSpan, BarHeight As Integer
+        KanaStr = Kana(RndInt(QuestionNo))
+        QuestionStr = Question(RndInt(QuestionNo))
+        RomanStr = Roman(RndInt(QuestionNo))
+        If RomanStr = "" Then Return True
+        Dim g As Graphics = InputWndPic.CreateGraphics()
+        KanaSize = TextRenderer.MeasureText(g, KanaStr, IPW_KanaFont, ProposedSize, TextFormatFlags.NoPrefix)
+        QuestionSize = TextRenderer.MeasureText(g, QuestionStr, IPW_Font, ProposedSize, TextFormatFlags.NoPrefix)
+        RomanStr_Size = TextRenderer.MeasureText(g, RomanStr, IPW_Font, ProposedSize, TextFormatFlags.NoPrefix)
+        ' An empty line keeps the height of a space with no width.
+        If KanaStr = "" Then
+            KanaSize = TextRenderer.MeasureText(g, " ", IPW_KanaFont, ProposedSize, TextFormatFlags.NoPrefix)
+            KanaSize.Width = 0
+        End If
+        If QuestionStr = "" Then
+            QuestionSize = TextRenderer.MeasureText(g, " ", IPW_Font, ProposedSize, TextFormatFlags.NoPrefix)
+            QuestionSize.Width = 0
+        End If
+        If ps.Resol_Height = 480 Then KanaSize.Height += 1
+        DrawSize = New Size(InputWnd_Size.Width - IPW_Margin * 2, InputWnd_Size.Height - IPW_Margin * 2)
+        If RomanStr_Size.Width >= DrawSize.Width Then
+            g.Dispose()
+            Return True
+        End If
+        '3行を縦中央に配置し、幅が収まる行は横中央、収まらない行はマージン位置から省略表示
+        HeightSpan = KanaSize.Height + QuestionSize.Height + RomanStr_Size.Height + CInt(8 * MainForm.ScreenScale)
+        KanaStr_Point.Y = CInt(InputWnd_Size.Height / 2 - HeightSpan / 2)
+        QuestionStr_Point.Y = KanaStr_Point.Y + KanaSize.Height
+        RomanStr_Point = New Point(CInt(InputWnd_Size.Width / 2 - RomanStr_Size.Width / 2), QuestionStr_Point.Y + QuestionSize.Height)
+        If KanaSize.Width < DrawSize.Width Then
+            KanaStr_Point.X = CInt(InputWnd_Size.Width / 2 - KanaSize.Width / 2)
+        Else
+            KanaStr_Point.X = IPW_Margin
+            KanaStr = ModificationStr(g, IPW_KanaFont, KanaStr, DrawSize.Width)
+        End If
+        If QuestionSize.Width < DrawSize.Width Then
+            QuestionStr_Point.X = CInt(InputWnd_Size.Width / 2 - QuestionSize.Width / 2)
+        Else
+            QuestionStr_Point.X = IPW_Margin
+            QuestionStr = ModificationStr(g, IPW_Font, QuestionStr, DrawSize.Width)
+        End If
+        g.Dispose()
+        ' The limit bar is as wide as the roman line, 2 × ScreenScale under it, and 3 ×
+        ' ScreenScale high, one pixel less without a border.
+        BarHeight = CInt(3 * MainForm.ScreenScale)
+        If ps.LimitBarBorderStyle = BorderStyle.None Then BarHeight -= 1
+        LimitBarPic_Size = New Size(RomanStr_Size.Width, BarHeight)
+        SetPictureBoxProperty(LimitBarPic, LimitBarPic_Size.Width, LimitBarPic_Size.Height, RomanStr_Point.X, RomanStr_Point.Y + RomanStr_Size.Height + CInt(2 * MainForm.ScreenScale))
+        Return False
+    End Function
 
     'ゲーム開始の１問目表示
     Private Sub DrawFirstQuestion()
@@ -1888,6 +2036,32 @@ Public Class GamePrevForm
                     DrawSelectStrRect()
                 End If
         End Select
+    End Sub
+
+    '選択肢をメッセージウィンドウに描画する処理
+    Private Sub DrawSelectStr()
+        ' The choices stand one under another from the window's margin, where MsgDraw starts its
+        ' text, each with its text's size as its rectangle. None is selected until the mouse or
+        ' an arrow key picks one.
+        Dim ProposedSize As Size
+        ' A message still being typed out would draw over the choices.
+        md_MsgWnd.DrawMsgTimer.Enabled = False
+        md_MsgWnd.MW_Drawing = False
+        ReDim SelectStrSize(SelectStr.GetLength(0) - 1), SelectStrPoint(SelectStr.GetLength(0) - 1)
+        Dim g As Graphics = MsgWndPic.CreateGraphics()
+        For i As Integer = 0 To SelectStr.GetLength(0) - 1
+            SelectStrSize(i) = TextRenderer.MeasureText(g, SelectStr(i, 0), md_MsgWnd.fnt, ProposedSize, TextFormatFlags.NoPrefix)
+            If i = 0 Then
+                SelectStrPoint(i) = New Point(md_MsgWnd.MW_Margin, md_MsgWnd.MW_Margin)
+            Else
+                SelectStrPoint(i) = New Point(md_MsgWnd.MW_Margin, SelectStrPoint(i - 1).Y + SelectStrSize(i - 1).Height)
+            End If
+        Next
+        g.Dispose()
+        ChoiceSelectNo = -1
+        SelectBlink = True
+        SelectFlag = True '選択肢使用中フラグ
+        DrawSelectStrRect()
     End Sub
 
     '選択肢の矩形を表示位置に描画する関数
