@@ -433,6 +433,12 @@ Partial Public Class MainForm
         TempPic = Nothing
         GraphSet.Dispose()
     End Sub
+    Private Sub StartBtnPic_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles StartBtnPic.MouseDown
+        If e.Button = Windows.Forms.MouseButtons.Left Then  'pictureboxを左クリックした場合のイベント
+            IsDragging = True
+            DiffPoint = New Point(e.X, e.Y)  'つかんだ位置を覚えておく
+        End If
+    End Sub
     Private Sub StartBtnPic_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles StartBtnPic.MouseUp
         If e.Button = Windows.Forms.MouseButtons.Left Then  'pictureboxを左クリックした場合のイベント
             ' Clamping and storing happen only on release; during the drag the picture may leave
@@ -565,6 +571,12 @@ Partial Public Class MainForm
         GraphSet.Dispose()
 
     End Sub
+    Private Sub ExitBtnPic_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ExitBtnPic.MouseDown
+        If e.Button = Windows.Forms.MouseButtons.Left Then  'pictureboxを左クリックした場合のイベント
+            IsDragging = True
+            DiffPoint = New Point(e.X, e.Y)  'つかんだ位置を覚えておく
+        End If
+    End Sub
     Private Sub ExitBtnPic_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ExitBtnPic.MouseUp
         If e.Button = Windows.Forms.MouseButtons.Left Then  'pictureboxを左クリックした場合のイベント
             IsDragging = False
@@ -615,6 +627,12 @@ Partial Public Class MainForm
                 DrawExitBtnPic()
                 ImageCopy(ExtraPic, ExtraBtnPic)
             End If
+        End If
+    End Sub
+    Private Sub ExtraBtnPic_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ExtraBtnPic.MouseDown
+        If e.Button = Windows.Forms.MouseButtons.Left Then  'pictureboxを左クリックした場合のイベント
+            IsDragging = True
+            DiffPoint = New Point(e.X, e.Y)  'つかんだ位置を覚えておく
         End If
     End Sub
     Private Sub ExtraBtnPic_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ExtraBtnPic.MouseUp

@@ -586,6 +586,17 @@ Partial Public Class MainForm
         If ScrSizeSettingFlag = False Then SelectForm_ImgReDraw() '画像を描画。
     End Sub
 
+    Private Sub SelectBtnPic_MouseDown( _
+    ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+
+        'EventConnectSettingで全ボタンに繋ぎ込まれる。
+
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            IsDragging = True
+            DiffPoint = New Point(e.X, e.Y)  'ボタン内でつかんだ位置。
+        End If
+    End Sub
+
     Private Sub SelectBtnPic_MouseUp( _
     ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
 
@@ -796,6 +807,15 @@ Partial Public Class MainForm
                 DrawCharInfoPic()                                        '目的の情報イメージ。
                 If InfoWnd_UnEnabledCheck.Checked = False Then DrawInfoWndBgPic() '情報ウィンドウ背景。
             End If
+        End If
+    End Sub
+
+    Private Sub CharInfoPic_MouseDown( _
+    ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CharInfoPic.MouseDown
+
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            IsDragging = True
+            DiffPoint = New Point(e.X, e.Y)  '画像内でつかんだ位置。
         End If
     End Sub
 

@@ -62,6 +62,14 @@ Partial Public Class MainForm
 
     End Sub
 
+    '「決定キー画像」マウスボタンダウン処理（ドラッグ開始）
+    Private Sub CharDecidPic_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CharDecidPic.MouseDown
+        If e.Button = MouseButtons.Left Then
+            IsDragging = True
+            DiffPoint = New Point(e.X, e.Y)  'つかんだ位置を覚えておく
+        End If
+    End Sub
+
     '「決定キー画像」マウスボタンアップ処理（ドラッグ中止）
     Private Sub CharDecidPic_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CharDecidPic.MouseUp
         If e.Button = MouseButtons.Left Then
@@ -181,6 +189,16 @@ Partial Public Class MainForm
             Call DrawInfoWndBgPic()  '情報ウィンドウ背景を描画
         End If
 
+    End Sub
+
+    '「情報ウィンドウＰＩＣ」マウスボタンダウン処理（ドラッグ開始）
+    Private Sub InfoWndPic_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles InfoWndPic.MouseDown
+        ' Moving drags InfoWndBgPic, the parent; the offset is taken inside InfoWndPic, as in
+        ' InfoWndPic_MouseMove.
+        If e.Button = MouseButtons.Left Then
+            IsDragging = True
+            DiffPoint = New Point(e.X, e.Y)
+        End If
     End Sub
 
     '「情報ウィンドウＰＩＣ」マウスボタンアップ処理（ドラッグ中止）
