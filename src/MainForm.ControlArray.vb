@@ -97,8 +97,8 @@ Partial Public Class MainForm
     '============================================================================
     '=== デザイナーのコントロールからコントロール配列を作成 =========================
     '============================================================================
-    ' Entry n's controls go to index n - 1, the number in their Tag. Runs once, before
-    ' EventConnectSetting and ParentControlSetting.
+    ' Entry n's controls go to index n - 1, the index the shared handlers read from the sender's
+    ' Tag. AppStarting calls this before EventConnectSetting and ParentControlSetting.
     Private Sub MakeControlArray()
         Dim i, j As Integer    'For構文カウンタ
 
