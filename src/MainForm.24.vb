@@ -527,10 +527,232 @@ Partial Public Class MainForm
     End Function
 #End Region
 
+#Region "  プロジェクトデータの初期化  #2"
+    ''' <summary>
+    ''' ps を新規プロジェクトの状態に戻す。画面への反映は続けて呼ぶ InterfaceSetting が行う。
+    ''' ファイルパスの未設定は文字列 "Nothing"、文字列は ""、キャラクター毎の配列は6人分すべてを埋める。
+    ''' </summary>
     Public Sub ProjectDataResetting()
+        Dim i, j As Integer
+
+        'プロジェクトファイルは未保存
+        ProjectFilePath = "Nothing"
+
+        ps = New ProjectSetting
+
+        With ps
+            .VersionInfo = 102
+
+            'タイトル画面
+            .GameTittle = ""
+            .IconImg = "Nothing"
+            .TittleImg = "Nothing"
+            .PRImg = "Nothing"
+            .TittleBGM = "Nothing"
+            .TittleSE = "Nothing"
+            .PlayMode = 0
+            .ExtraMode = 0
+            .StartBtnImg = "Nothing"
+            .Ro_StartBtnImg = "Nothing"
+            .ExitBtnImg = "Nothing"
+            .Ro_ExitBtnImg = "Nothing"
+            .ExtraBtnImg = "Nothing"
+            .Ro_ExtraBtnImg = "Nothing"
+            .StartBtn_Point = New Point(349, 280)
+            .ExitBtn_Point = New Point(349, 340)
+            .ExtraBtn_Point = New Point(349, 400)
+            .TittleBtn_Size = New Size(100, 35)
+            ' 音量は0～1000（音量バーの目盛×100）、文字送り速度は0～100（目盛×10）
+            .BGMVolume = 1000
+            .SEVolume = 1000
+            .VoiceVolume = 1000
+            .VoiceOpt = False
+            .MsgSpeed = 50
+            .ScreenRatio = 0
+            .ScreenSize = 0
+            .Resol_Width = 480
+            .Resol_Height = 480
+
+            'キャラクター選択画面
+            .SelectBgImg = "Nothing"
+            .SelectBgColor_A = 255 : .SelectBgColor_R = 0 : .SelectBgColor_G = 0 : .SelectBgColor_B = 0
+            .SelectBtn_Size = New Size(160, 60)
+            .InfoImgPrevMode = 0
+            .InfoImgPrevIndex = 0
+            .InfoImg_Point = New Point(221, 45)
+            .InfoImg_Size = New Size(230, 317)
+            .DecidImgPrevIndex = 0
+            .DecidImg_Point = New Point(221, 45)
+            .DecidImg_Size = New Size(230, 317)
+            .IW_FrameImg = "Nothing"
+            .InfoWnd_Point = New Point(221, 370)
+            .InfoWnd_Size = New Size(230, 85)
+            .IW_BgColor_A = 255 : .IW_BgColor_R = 0 : .IW_BgColor_G = 0 : .IW_BgColor_B = 0
+            .IW_BgColorOpt = True
+            .IW_FontColor_A = 255 : .IW_FontColor_R = 255 : .IW_FontColor_G = 255 : .IW_FontColor_B = 255
+            .IW_FontStyle = FontStyle.Regular
+            .IW_ShadowColor_A = 255 : .IW_ShadowColor_R = 128 : .IW_ShadowColor_G = 128 : .IW_ShadowColor_B = 128
+            .IW_ShadowOpt = False
+            .InfoMsgPrevIndex = 0
+            .SelectBGM = "Nothing"
+            .SelectSE = "Nothing"
+
+            '対戦画面
+            .MW_FrameImg = "Nothing"
+            .MW_BgColor_A = 255 : .MW_BgColor_R = 0 : .MW_BgColor_G = 0 : .MW_BgColor_B = 0
+            .MW_BgColorOpt = True
+            .MW_FontColor_A = 255 : .MW_FontColor_R = 255 : .MW_FontColor_G = 255 : .MW_FontColor_B = 255
+            .MW_FontStyle = FontStyle.Regular
+            .MW_ShadowColor_A = 255 : .MW_ShadowColor_R = 128 : .MW_ShadowColor_G = 128 : .MW_ShadowColor_B = 128
+            .MW_ShadowOpt = False
+            .MW_RectColor_A = 255 : .MW_RectColor_R = 255 : .MW_RectColor_G = 255 : .MW_RectColor_B = 0
+            .IPW_FrameImg = "Nothing"
+            .IPW_BgColor_A = 255 : .IPW_BgColor_R = 0 : .IPW_BgColor_G = 0 : .IPW_BgColor_B = 0
+            .IPW_BgColorOpt = True
+            .IPW_FontColor_A = 255 : .IPW_FontColor_R = 255 : .IPW_FontColor_G = 255 : .IPW_FontColor_B = 255
+            .IPW_TypeMissColor_A = 255 : .IPW_TypeMissColor_R = 255 : .IPW_TypeMissColor_G = 0 : .IPW_TypeMissColor_B = 0
+            .IPW_AfterColor_A = 255 : .IPW_AfterColor_R = 128 : .IPW_AfterColor_G = 128 : .IPW_AfterColor_B = 128
+            .IPW_ShadowColor_A = 255 : .IPW_ShadowColor_R = 128 : .IPW_ShadowColor_G = 128 : .IPW_ShadowColor_B = 128
+            .IPW_ShadowOpt = False
+            .LimitBarColor_A = 255 : .LimitBarColor_R = 255 : .LimitBarColor_G = 255 : .LimitBarColor_B = 0
+            .LimitBarBorderStyle = BorderStyle.None
+            .InputOpt = 0
+            .RomanStyle = 0
+            .QuestionInterval = 1000
+            .IPW_Prev = 0
+            .KanaSample(0) = ""
+            .QuestionSample(0) = ""
+            .LifeBgColor_A = 255 : .LifeBgColor_R = 0 : .LifeBgColor_G = 0 : .LifeBgColor_B = 0
+            .LifeBgColorOpt = True
+            .LifeColor_A = 255 : .LifeColor_R = 0 : .LifeColor_G = 255 : .LifeColor_B = 0
+            .LifeBorderStyle = BorderStyle.None
+            ' ライフのフォントは「太字」「太字＋斜体」の2択
+            .LifeFontStyle = FontStyle.Bold
+            .P_Name = ""
+            .P_Life = 100
+            .P_LifeMode = 0
+            .P_LifeImg = "Nothing"
+            .P_LifeOpt = 0
+            .CountDownEffect = 0
+            .CountDownTextPrevIndex = 0
+            .CountDownImgPrevIndex = 0
+            For i = 0 To 3
+                .CountDownText(i) = ""
+                .CountDownImg(i) = "Nothing"
+            Next
+            .CountDownImg_Size = New Size(200, 51)
+            .CountDownInterval = 1000
+            ' 揺れ幅の選択肢は2～5
+            .QuakeBlink = 2
+            .StandImg_Size = New Size(200, 400)
+            .ClickSE = "Nothing"
+            .WinSE = "Nothing"
+            .LoseSE = "Nothing"
+            .TypeMissSE = "Nothing"
+
+            'おまけ（アルバム）画面
+            .ExtraBgImg = "Nothing"
+            .ExtraBgColor_A = 255 : .ExtraBgColor_R = 0 : .ExtraBgColor_G = 0 : .ExtraBgColor_B = 0
+            .LinkColor_A = 255 : .LinkColor_R = 0 : .LinkColor_G = 128 : .LinkColor_B = 255
+            .SelectPageColor_A = 255 : .SelectPageColor_R = 255 : .SelectPageColor_G = 255 : .SelectPageColor_B = 255
+            .BlindImg = "Nothing"
+            .ExtraBGM = "Nothing"
+            .ExtraSE = "Nothing"
+
+            'ゲームオーバー・スタッフロール
+            .GameOverOpt = False
+            .GO_CommonImg = "Nothing"
+            .GO_CharImgPrevIndex = 0
+            .GameOverBGM = "Nothing"
+            .StaffrollMsg = ""
+            .StaffrollMode = 0
+            .StaffrollBGM = "Nothing"
+            .StaffrollPrevImg = "Nothing"
+
+            '問題（QuestionNameListの並びと対応する。空の名前1つが問題なしの状態）
+            .QuestionName(0) = ""
+            .QuestionData(0) = ""
+
+            'キャラクター毎の設定
+            For i = 0 To .EntryCount - 1
+                ' 登録状況は「種別,追加登録条件」。1キャラ目のみ初期登録、他は未登録
+                If i = 0 Then
+                    .EntrySetting(i) = "1,"
+                Else
+                    .EntrySetting(i) = "0,"
+                End If
+                .SelectBtnImg(i) = "Nothing"
+                .Ro_SelectBtnImg(i) = "Nothing"
+                .SelectBtn_Point(i) = New Point(35, 45 + 70 * i)
+                ' Zオーダーは0～EntryCount-1がそれぞれ1回ずつ現れること
+                .SelectBtn_ZOrder(i) = i
+                .InfoImg(i) = "Nothing"
+                .DecidImg(i) = "Nothing"
+                .InfoMsg(i) = ""
+                .InfoVoice(i) = "Nothing"
+
+                .C_Name(i) = ""
+                .C_Life(i) = 100
+                .DefaultImg(i) = "Nothing"
+                .DefFaceImg(i) = "Nothing"
+                .MainBGM(i) = "Nothing"
+                .DefQuestion(i) = ""
+                .TypeMissSubTime(i) = 50
+                .InputLimitTime(i) = 100
+                .WinImg(i) = "Nothing"
+                .WinfaceImg(i) = "Nothing"
+                .LoseImg(i) = "Nothing"
+                .LoseFaceImg(i) = "Nothing"
+                ReDim .WinMsg(i)(2)
+                ReDim .WinVoice(i)(2)
+                ReDim .LoseMsg(i)(2)
+                ReDim .LoseVoice(i)(2)
+                For j = 0 To 2
+                    .WinMsg(i)(j) = ""
+                    .WinVoice(i)(j) = "Nothing"
+                    .LoseMsg(i)(j) = ""
+                    .LoseVoice(i)(j) = "Nothing"
+                Next
+                ' 「<ライフ,イベント名>」の並び。ライフ0の行は固定（編集・削除不可）
+                .WinEventReq(i) = "<0,エンディング>"
+                .LoseEventReq(i) = "<0,ゲームオーバー>"
+
+                .ThumbnailSetting(i) = ""
+                .GO_CharImg(i) = "Nothing"
+
+                ' 固定イベント3つ（名前の変更・削除不可）。スクリプトとルート設定はイベント追加時と同じ初期値
+                .EventName(i) = New String() {"オープニング", "エンディング", "ゲームオーバー"}
+                ReDim .EventScript(i)(2)
+                ReDim .RouteSetting(i)(2)
+                For j = 0 To 2
+                    .EventScript(i)(j) = "<label メイン>$$" & "</label メイン>$$"
+                    .RouteSetting(i)(j) = "<>,<>,<>,<>,<>,<>,<>,<>,<>,<>,< :メイン>"
+                Next
+            Next
+        End With
     End Sub
 
+    ''' <summary>
+    ''' 未認証時にプロジェクトを開いた場合、Restriction で操作できなくなる設定を試用版で使える値に戻す。
+    ''' </summary>
     Private Sub ResetToTrialMode()
+        Dim i As Integer
+
+        With ps
+            '1キャラ目のみ初期登録とし、2キャラ目以降は未登録にする
+            .EntrySetting(0) = "1,"
+            For i = 1 To .EntryCount - 1
+                .EntrySetting(i) = "0,"
+            Next
+            .PlayMode = 0           'キャラクター選択モード
+            .ExtraMode = 0          'おまけ（アルバム）未設定
+            .VoiceOpt = False       '音声を使用しない
+            .GameOverOpt = False    'ゲームオーバー画像は共通
+        End With
+
+        '1キャラ目のスクリプトとルート設定を試用版の形式に変換する
+        RestrictionConv()
     End Sub
+#End Region
 
 End Class
