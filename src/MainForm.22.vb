@@ -937,7 +937,91 @@ Partial Public Class MainForm
     '#End Region
 
 
+    '--------------------------------------------------
+    '【入力成功時メッセージ】【入力失敗時メッセージ】スクリプト追加再設定プロシージャ
     Private Sub SetMsgReSettingScript(ByVal CharIndex As Short, ByVal EventCode As String, ByVal LineNo As Integer, ByVal eMode As Short)
+
+        Dim MRfrm As New MsgReSettingEditForm(EventCode)
+
+        ' New lines start with three empty messages without voice.
+        For i As Integer = 0 To 2
+            MRfrm.Msg(i) = ""
+            MRfrm.Voice(i) = "Nothing"
+        Next
+
+        If eMode = 1 Then
+
+            Dim zzz As String
+            zzz = CType(ScriptSubList(CharIndex).Items.Item(LineNo), String)
+            Dim SearchPoint As Integer
+            SearchPoint = zzz.IndexOf("//")
+
+            ' Skips "//" plus <" (4 characters) and drops the final ">". The boxes are separated by
+            ' >,<" and each is message":voice, as GamePrevForm.MsgReSetting reads them. Example:
+            ' <"a":x.wav>,<"b":Nothing>,<"":Nothing> gives "a" with x.wav, "b" and "".
+            zzz = zzz.Substring(SearchPoint + 4)
+            zzz = zzz.Remove(zzz.Length - 1)
+            Dim Box() As String = zzz.Split(New String() {">,<"""}, StringSplitOptions.None)
+
+            For i As Integer = 0 To Math.Min(Box.Length, 3) - 1
+                SearchPoint = Box(i).IndexOf(""":")
+                MRfrm.Msg(i) = Box(i).Remove(SearchPoint)
+                MRfrm.Voice(i) = Box(i).Substring(SearchPoint + 2)
+            Next
+
+        End If
+
+        MRfrm.ShowDialog()
+
+        If MRfrm.OkBtnClickFlag = True Then
+
+            ' ScriptSubList keeps the voice paths, ScriptList only their file names, as
+            ' LoadScriptLine shows a loaded line.
+            Dim SubLine As String = EventCode & "//"
+            Dim ViewLine As String = EventCode & "//"
+            For i As Integer = 0 To 2
+                If i > 0 Then
+                    SubLine = SubLine & ","
+                    ViewLine = ViewLine & ","
+                End If
+                SubLine = SubLine & "<""" & MRfrm.Msg(i) & """:" & MRfrm.Voice(i) & ">"
+                ViewLine = ViewLine & "<""" & MRfrm.Msg(i) & """:" & GetFileName(MRfrm.Voice(i), True) & ">"
+            Next
+
+            If eMode = 0 Then
+                '新規記述時（スクリプトリストフィールドをクリックしなかった時）
+                If LineNo = -1 Then
+
+                    ScriptList(CharIndex).Items.Add(ViewLine)
+                    ScriptSubList(CharIndex).Items.Add(SubLine)
+                    ScriptList(CharIndex).SelectedIndex = ScriptList(CharIndex).Items.Count - 1
+
+                Else
+
+                    ScriptList(CharIndex).Items.Insert(LineNo + 1, ViewLine)
+                    ScriptSubList(CharIndex).Items.Insert(LineNo + 1, SubLine)
+                    ScriptList(CharIndex).SelectedIndex = LineNo + 1
+
+                End If
+
+            ElseIf eMode = 1 Then
+
+                '既存編集時
+                ScriptList(CharIndex).Items.RemoveAt(LineNo)
+                ScriptSubList(CharIndex).Items.RemoveAt(LineNo)
+                ScriptList(CharIndex).Items.Insert(LineNo, ViewLine)
+                ScriptSubList(CharIndex).Items.Insert(LineNo, SubLine)
+                ScriptList(CharIndex).SelectedIndex = LineNo
+
+            End If
+
+            Call SaveScript(CharIndex)
+            Call SetScriptEditBtnEnabled(CharIndex, True)
+
+        End If
+
+        MRfrm.Dispose()
+
     End Sub
 
 End Class
