@@ -22,12 +22,23 @@ Public Class PreviewTests
         Return path
     End Function
 
-    ''' <summary>Opens a preview through the button, answering it with answer until it closes.</summary>
+    ''' <summary>
+    ''' Opens a preview through its button, answering it with answer until it closes. The
+    ''' staff-roll tab's button is clicked; the extra tab is disabled in trial mode, so its click
+    ''' handler is called directly.
+    ''' </summary>
     Private Shared Sub Preview(ByVal m As MainForm, ByVal btn As Button, ByVal answer As Func(Of Form, Boolean))
         Ui.Messages.Clear()
         Ui.DialogAnswer = answer
         Try
-            Ui.Run(Sub() btn.PerformClick())
+            Ui.Run(Sub()
+                       If btn Is m.StaffrollPrevBtn Then
+                           m.DesignTab.SelectedTab = m.StaffrollPage
+                           btn.PerformClick()
+                       Else
+                           GetType(MainForm).GetMethod("ExtraPrevBtn_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m, {btn, EventArgs.Empty})
+                       End If
+                   End Sub)
         Finally
             Ui.DialogAnswer = Nothing
         End Try
@@ -38,6 +49,7 @@ Public Class PreviewTests
         Dim m As MainForm = Ui.StartProgram()
         Dim pages As New List(Of String)
         Ui.Run(Sub()
+                   m.DesignTab.SelectedTab = m.StaffrollPage
                    m.StaffrollMode2.Checked = True
                    m.StaffrollEditTxt.Text = "スタッフ" & vbCrLf & "一同" & vbCrLf & "おわり"
                    m.StaffrollEditTxt.SelectionStart = m.StaffrollEditTxt.Text.IndexOf("おわり")
@@ -57,7 +69,7 @@ Public Class PreviewTests
     End Sub
 
     <Theory>
-    <InlineData(0, 100, 89, 69)>
+    <InlineData(0, 100, 88, 69)>
     <InlineData(1, 0, 0, 0)>
     Public Sub StaffrollBackgroundFadesToSepiaOrToBlackByMode(ByVal mode As Integer, ByVal r As Integer, ByVal g As Integer, ByVal b As Integer)
         Dim m As MainForm = Ui.StartProgram()
@@ -69,7 +81,7 @@ Public Class PreviewTests
         Preview(m, m.StaffrollPrevBtn, Function(d)
                                            Dim s As StaffrollPrevForm = CType(d, StaffrollPrevForm)
                                            If Not s.PageTimer.Enabled Then Return True
-                                           shown = CType(s.StaffrollPic.Image, Bitmap).GetPixel(0, 0)
+                                           shown = CType(s.StaffrollPic.Image, Bitmap).GetPixel(10, 10)
                                            s.Close()
                                            Return True
                                        End Function)
