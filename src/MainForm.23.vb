@@ -130,7 +130,9 @@ Partial Public Class MainForm
         ff = "【--改ページ--】"
         ' Markers with CrLf on both sides are replaced first, then one side, then bare, so the
         ' line breaks around a page break become part of the <p> instead of extra <br>. "A" CrLf
-        ' marker CrLf "B" becomes A<p>B, and ReplaceFrom turns it back.
+        ' marker CrLf "B" becomes A<p>B, and ReplaceFrom turns it back. Lines joined by Lf alone
+        ' (Mono's TextBox) are made CrLf first.
+        s = s.Replace(ControlChars.CrLf, ControlChars.Lf).Replace(ControlChars.Lf, ControlChars.CrLf)
         s = s.Replace(ControlChars.CrLf & ff & ControlChars.CrLf, "<p>")
         s = s.Replace(ControlChars.CrLf & ff, "<p>")
         s = s.Replace(ff & ControlChars.CrLf, "<p>")

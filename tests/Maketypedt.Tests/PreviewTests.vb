@@ -51,7 +51,8 @@ Public Class PreviewTests
         Ui.Run(Sub()
                    m.DesignTab.SelectedTab = m.StaffrollPage
                    m.StaffrollMode2.Checked = True
-                   m.StaffrollEditTxt.Text = "スタッフ" & vbCrLf & "一同" & vbCrLf & "おわり"
+                   ' Lines as typed into Mono's TextBox, joined by Lf alone.
+                   m.StaffrollEditTxt.Text = "スタッフ" & vbLf & "一同" & vbLf & "おわり"
                    m.StaffrollEditTxt.SelectionStart = m.StaffrollEditTxt.Text.IndexOf("おわり")
                    m.SR_FormFeedInsBtn.PerformClick()
                End Sub)
