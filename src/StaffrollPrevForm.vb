@@ -1,15 +1,15 @@
 ''' <summary>
 ''' Plays the staff roll from a ProjectSetting as the game's ending shows it: the preview image
-''' (StaffrollPrevImg) fades to sepia (StaffrollMode 0) or to black (1), then the pages of
-''' StaffrollMsg, as ReplaceTo in MainForm.23.vb stores them (pages split at "<p>", lines at
-''' "<br>"), follow one per PageTimer interval over it while StaffrollBGM plays.
+''' (StaffrollPrevImg) stays for one PageTimer interval and fades to sepia (StaffrollMode 0) or to
+''' black (1); then the pages of StaffrollMsg, as ReplaceTo in MainForm.23.vb stores them (pages
+''' split at "<p>", lines at "<br>"), follow one per interval over it while StaffrollBGM plays.
 ''' </summary>
 Public Class StaffrollPrevForm
     Private ps As ProjectSetting
     Private ms As MciSound   'サウンドクラスのインスタンス保持
     Private Staffroll_Font As Font 'スタッフロールのフォントを保持するフィールド
     Private StaffrollPage() As String 'ページ単位のスタッフロール文字列を保持する配列変数
-    Private PageIndex As Integer      '表示中のページのインデックス
+    Private PageIndex As Integer      '表示中のページのインデックス（-1 はフェードアウト前）
     Private BgImg As Image            'フェードアウト後の背景画像を保持するフィールド
 
     Public Sub New(ByVal _ps As ProjectSetting)
@@ -40,29 +40,28 @@ Public Class StaffrollPrevForm
         ms = New MciSound(ps)
         '背景画像の読み込み（"Nothing" の場合は透明のまま）
         PictureDraw.PrevLoadPicture(StaffrollPic, ps.StaffrollPrevImg)
-    End Sub
-
-    'フォーム表示後、背景をフェードアウトしてスタッフロール開始
-    Private Sub StaffrollPrevForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ms.BGM_Play(ps.StaffrollBGM, True)
-        ' FadeOut draws on the screen and disposes the image it is given, so it gets a copy. The
-        ' faded result is then kept as the background of every page.
-        PictureDraw.FadeOut(StaffrollPic, New Bitmap(StaffrollPic.Image), ps.StaffrollMode)
-        If ps.StaffrollMode = 0 Then
-            BgImg = PictureDraw.MonotoneEffect(StaffrollPic.Image, 1)
-        Else
-            PictureDraw.DrawBackColor(StaffrollPic)
-            BgImg = StaffrollPic.Image
-        End If
-        PageIndex = 0
-        DrawStaffrollPage()
+        ' The image stays for one interval; the first tick fades it and shows the first page.
+        PageIndex = -1
         PageTimer.Enabled = True
     End Sub
 
     'ページ送りのタイマーイベント
     Private Sub PageTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageTimer.Tick
         ' The last page stays for one interval too; the next tick ends the preview.
-        If PageIndex < StaffrollPage.Length - 1 Then
+        If PageIndex = -1 Then
+            ' FadeOut draws on the screen and disposes the image it is given, so it gets a copy.
+            ' The faded result is kept as the background of every page.
+            PictureDraw.FadeOut(StaffrollPic, New Bitmap(StaffrollPic.Image), ps.StaffrollMode)
+            If ps.StaffrollMode = 0 Then
+                BgImg = PictureDraw.MonotoneEffect(StaffrollPic.Image, 1)
+            Else
+                PictureDraw.DrawBackColor(StaffrollPic)
+                BgImg = StaffrollPic.Image
+            End If
+            PageIndex = 0
+            DrawStaffrollPage()
+        ElseIf PageIndex < StaffrollPage.Length - 1 Then
             PageIndex += 1
             DrawStaffrollPage()
         Else

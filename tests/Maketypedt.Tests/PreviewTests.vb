@@ -59,7 +59,7 @@ Public Class PreviewTests
         Preview(m, m.StaffrollPrevBtn, Function(d)
                                            Dim s As StaffrollPrevForm = CType(d, StaffrollPrevForm)
                                            s.PageTimer.Interval = 300
-                                           If s.PageTimer.Enabled Then
+                                           If Field(Of Integer)(s, "PageIndex") >= 0 Then
                                                Dim page As String = Field(Of String())(s, "StaffrollPage")(Field(Of Integer)(s, "PageIndex"))
                                                If pages.Count = 0 OrElse pages(pages.Count - 1) <> page Then pages.Add(page)
                                            End If
@@ -81,7 +81,8 @@ Public Class PreviewTests
                End Sub)
         Preview(m, m.StaffrollPrevBtn, Function(d)
                                            Dim s As StaffrollPrevForm = CType(d, StaffrollPrevForm)
-                                           If Not s.PageTimer.Enabled Then Return True
+                                           s.PageTimer.Interval = 300
+                                           If Field(Of Integer)(s, "PageIndex") < 0 Then Return True
                                            shown = CType(s.StaffrollPic.Image, Bitmap).GetPixel(10, 10)
                                            s.Close()
                                            Return True
