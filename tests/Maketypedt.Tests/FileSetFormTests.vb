@@ -15,21 +15,13 @@ Public Class FileSetFormTests
         Return p
     End Function
 
-    ''' <summary>Shows the dialog modally, as the callers do; answer works it once, then it is closed if still open.</summary>
+    ''' <summary>Shows the dialog modally, as the callers do; answer works it, then it is closed if still open.</summary>
     Private Shared Sub Show(ByVal d As Form, ByVal answer As Action)
-        Dim busy As Boolean = False
         Ui.Messages.Clear()
         Ui.DialogAnswer = Function(f As Form)
                               If f IsNot d Then Return False
-                              If Not busy Then
-                                  busy = True
-                                  ' Run after this tick: Mono fires no tick inside a running one, and a
-                                  ' refused OK opens a message box that a later tick must answer.
-                                  d.BeginInvoke(New MethodInvoker(Sub()
-                                                                      answer()
-                                                                      If d.Visible Then d.Close()
-                                                                  End Sub))
-                              End If
+                              answer()
+                              If d.Visible Then d.Close()
                               Return True
                           End Function
         Try
