@@ -9,7 +9,10 @@ Public Class FileSetFormTests
 
     Private Shared Function NewFile(ByVal ext As String) As String
         Dim p As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ext)
-        Using b As New Bitmap(2, 2)
+        ' Blue with a magenta top-left pixel, the colour the transparency option keys out.
+        Using b As New Bitmap(4, 4), g As Graphics = Graphics.FromImage(b)
+            g.Clear(Color.Blue)
+            b.SetPixel(0, 0, Color.Magenta)
             b.Save(p, Imaging.ImageFormat.Png)
         End Using
         Return p
@@ -32,7 +35,31 @@ Public Class FileSetFormTests
     End Sub
 
     <Fact>
-    Public Sub ImageSetFormReturnsTheChosenFileWithTransparencyOnlyWhenTicked()
+    Public Sub TitleImageChosenWithTransparencyIsStoredAndDrawnKeyed()
+        Dim f As MainForm = Ui.StartProgram()
+        Dim img As String = NewFile(".png")
+        Ui.DialogAnswer = Function(d As Form)
+                              Dim i As ImageSetForm = TryCast(d, ImageSetForm)
+                              If i Is Nothing Then Return False
+                              i.FilePathTxt.Text = img
+                              i.TransparentChk.Checked = True
+                              i.OkBtn.PerformClick()
+                              Return True
+                          End Function
+        Try
+            Ui.Run(Sub() f.TittleImgSetBtn.PerformClick())
+        Finally
+            Ui.DialogAnswer = Nothing
+        End Try
+        Assert.Equal(img & ",true", f.ps.TittleImg)
+        Assert.Equal(f.GetFileName(img), Ui.Run(Function() f.TittleImgTxt.Text))
+        ' PictureDraw read ",true": the image is drawn with its top-left colour made transparent.
+        Dim drawn As Bitmap = Ui.Run(Function() New Bitmap(f.TempTittlePic.Image))
+        Assert.Equal({0, 255}, {drawn.GetPixel(0, 0).A, drawn.GetPixel(3, 3).A})
+    End Sub
+
+    <Fact>
+    Public Sub ImageSetFormReturnsThePlainPathWhenTransparencyIsNotTicked()
         Dim img As String = NewFile(".png")
         Dim plain As ImageSetForm = Ui.Run(Function() New ImageSetForm(0, False, ImgFilter))
         plain.FilePath = "Nothing"
@@ -42,14 +69,6 @@ Public Class FileSetFormTests
                     End Sub)
         Assert.True(plain.OkBtnClickFlag)
         Assert.Equal(img, plain.FilePath)
-
-        Dim keyed As ImageSetForm = Ui.Run(Function() New ImageSetForm(0, False, ImgFilter))
-        keyed.FilePath = img
-        Show(keyed, Sub()
-                        keyed.TransparentChk.Checked = True
-                        keyed.OkBtn.PerformClick()
-                    End Sub)
-        Assert.Equal(img & ",true", keyed.FilePath)
     End Sub
 
     <Fact>
