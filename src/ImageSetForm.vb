@@ -79,7 +79,7 @@ Public Class ImageSetForm
         ImgOpenFileDialog.FileName = ""
         If ImgOpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             MainForm.aps.ImgFilterIndex = ImgOpenFileDialog.FilterIndex
-            FilePathTxt.Text = ImgOpenFileDialog.FileName
+            FilePathTxt.Text = ImgOpenFileDialog.FileName.Replace("/", "\")
         End If
     End Sub
 

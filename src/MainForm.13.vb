@@ -44,7 +44,7 @@ Partial Public Class MainForm
                 ' Image.FromFile keeps the file open until Dispose, so the image is disposed as
                 ' soon as its size is read. On any load failure, p1 falls back to p2's size.
                 Dim Img As Image
-                Img = Image.FromFile(CopyPath)
+                Img = Image.FromFile(CopyPath.Replace("\"c, IO.Path.DirectorySeparatorChar))
                 p1.Width = Img.Width
                 p1.Height = Img.Height
                 Img.Dispose()

@@ -196,7 +196,7 @@ Partial Public Class MainForm
             Try    '例外を取得するためにトライキャッチを記述
                 ' Image.FromFile keeps the file locked until the image is disposed. The image is
                 ' read only for its size and released right away.
-                Dim Img As Image = Drawing.Image.FromFile(Path) '画像を実態のない状態のImateクラスに読み込む
+                Dim Img As Image = Drawing.Image.FromFile(Path.Replace("\"c, IO.Path.DirectorySeparatorChar)) '画像を実態のない状態のImateクラスに読み込む
 
                 'ピクチャーボックスのサイズをロードした画像と同一に
                 CountDownPic.Size = New Size(Img.Width, Img.Height)

@@ -34,7 +34,7 @@ Public Class PictureDraw
             '画像の描画
             Try
                 Dim tmpbmp As Bitmap
-                tmpbmp = CType(Image.FromFile(FilePath), Bitmap)
+                tmpbmp = CType(Image.FromFile(FilePath.Replace("\"c, IO.Path.DirectorySeparatorChar)), Bitmap)
                 If colorkey = True Then
                     tmpbmp.MakeTransparent(tmpbmp.GetPixel(0, 0))
                 End If
@@ -73,7 +73,7 @@ Public Class PictureDraw
             '画像の描画
             Try
                 Dim tmpbmp As Bitmap
-                tmpbmp = CType(Image.FromFile(FilePath), Bitmap)
+                tmpbmp = CType(Image.FromFile(FilePath.Replace("\"c, IO.Path.DirectorySeparatorChar)), Bitmap)
                 If colorkey = True Then
                     tmpbmp.MakeTransparent(tmpbmp.GetPixel(0, 0))
                 End If

@@ -52,7 +52,7 @@ Public Class SoundSetForm
         SoundOpenFileDialog.FileName = ""
         If SoundOpenFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             MainForm.aps.SoundFilterIndex = SoundOpenFileDialog.FilterIndex
-            FilePathTxt.Text = SoundOpenFileDialog.FileName
+            FilePathTxt.Text = SoundOpenFileDialog.FileName.Replace("/", "\")
         End If
     End Sub
 
