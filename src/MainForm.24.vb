@@ -450,7 +450,7 @@ Partial Public Class MainForm
             OpenProjectFileDialog.FileName = ""
         End If
         If OpenProjectFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ProjectFilePath = OpenProjectFileDialog.FileName
+            ProjectFilePath = OpenProjectFileDialog.FileName.Replace("/", "\")
             aps.CurrentPrjFilePath = ProjectFilePath
             XmlSerialize.P_DeSerialize(ProjectFilePath, ps)
             ' Projects loaded with VersionInfo below 102 are raised to 102, so a later save writes
@@ -506,7 +506,7 @@ Partial Public Class MainForm
                     If SaveProjectFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                         ' The path is recorded before FileBackup so the save goes to the chosen
                         ' file.
-                        ProjectFilePath = SaveProjectFileDialog.FileName
+                        ProjectFilePath = SaveProjectFileDialog.FileName.Replace("/", "\")
                         aps.CurrentPrjFilePath = ProjectFilePath
                         FileBackup()
                     End If

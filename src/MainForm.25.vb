@@ -324,7 +324,7 @@ Partial Public Class MainForm
             MessageBox.Show("プロジェクトファイルの保存先を指定して下さい", "インフォメーション", MessageBoxButtons.OK, MessageBoxIcon.Information)
             SaveFileDialogSetting()
             If SaveProjectFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-                ProjectFilePath = SaveProjectFileDialog.FileName
+                ProjectFilePath = SaveProjectFileDialog.FileName.Replace("/", "\")
                 ' Recorded so the next save dialog opens in this project's folder.
                 aps.CurrentPrjFilePath = ProjectFilePath
                 FileBackup()
@@ -340,7 +340,7 @@ Partial Public Class MainForm
 
         If SaveProjectFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-            ProjectFilePath = SaveProjectFileDialog.FileName
+            ProjectFilePath = SaveProjectFileDialog.FileName.Replace("/", "\")
             aps.CurrentPrjFilePath = ProjectFilePath
 
             IOExceptionFlag = False '初期化
@@ -637,7 +637,7 @@ Partial Public Class MainForm
             MessageBox.Show("プロジェクトファイルの保存先を指定して下さい", "インフォメーション", MessageBoxButtons.OK, MessageBoxIcon.Information)
             SaveFileDialogSetting()
             If SaveProjectFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-                ProjectFilePath = SaveProjectFileDialog.FileName
+                ProjectFilePath = SaveProjectFileDialog.FileName.Replace("/", "\")
                 aps.CurrentPrjFilePath = ProjectFilePath
                 FileBackup()
 
