@@ -39,7 +39,7 @@ Public Class MakeRoman
             '------------------------------------------------------------------
             ' 入力文字から全てひらがなの文字列を作る
             '------------------------------------------------------------------
-            Dim str As String = StrConv(Kana(i), VbStrConv.Hiragana Or VbStrConv.Wide Or VbStrConv.Lowercase, 0)
+            Dim str As String = StrConv(Kana(i), VbStrConv.Hiragana Or VbStrConv.Wide Or VbStrConv.Lowercase, 0).Replace("ゔ", "ヴ").Replace("ゕ", "ヵ").Replace("ゖ", "ヶ")
             Roman(i) = ""
 
             Dim j As Integer = 0
