@@ -20,6 +20,49 @@ Public Class MakeRomanTests
     End Function
 
     <Fact>
+    Public Sub AddedQuestionShowsRomajiThatFollowsTheOptions()
+        Dim f As MainForm = Ui.StartProgram()
+        Dim Cmbs() As ComboBox = {f.RomanOptCmb_Si, f.RomanOptCmb_N, f.RomanStyleCmb}
+        Ui.DialogAnswer = Function(d)
+                              If TypeOf d Is QuestionNameEditForm Then
+                                  CType(d, QuestionNameEditForm).QuestionNameTxt.Text = "ローマ字テスト"
+                                  CType(d, QuestionNameEditForm).OkBtn.PerformClick()
+                              ElseIf TypeOf d Is QuestionEditForm Then
+                                  CType(d, QuestionEditForm).KanaTxt.Text = "しんぶん"
+                                  CType(d, QuestionEditForm).QuestionTxt.Text = "新聞"
+                                  CType(d, QuestionEditForm).OkBtn.PerformClick()
+                              Else
+                                  Return False
+                              End If
+                              Return True
+                          End Function
+        Try
+            Ui.Run(Sub()
+                       f.DesignTab.SelectedTab = f.QuestionEditPage
+                       f.QuestionNameAddBtn.PerformClick()
+                       f.QuestionAddBtn.PerformClick()
+                   End Sub)
+            Assert.Equal("sinbun", Ui.Run(Function() CStr(f.QuestionList.Item(2, 0).Value)))
+            Ui.Run(Sub()
+                       For Each c As ComboBox In Cmbs
+                           c.SelectedIndex = 1
+                       Next
+                   End Sub)
+            Assert.Equal("SHINNBUNN", Ui.Run(Function() CStr(f.QuestionList.Item(2, 0).Value)))
+        Finally
+            Ui.DialogAnswer = Nothing
+            Ui.MessageAnswer = DialogResult.Yes
+            Ui.Run(Sub()
+                       For Each c As ComboBox In Cmbs
+                           c.SelectedIndex = 0
+                       Next
+                       If f.QuestionNameList.Items.Count > 0 Then f.QuestionNameDelBtn.PerformClick()
+                   End Sub)
+            Ui.MessageAnswer = DialogResult.OK
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub KanaWordsGetTheirRomajiOnTheFirstCandidates()
         Assert.Equal(New String() {
             "kyouha ii tenki", "sinbun", "fairu", "vaiorin", "ili",
