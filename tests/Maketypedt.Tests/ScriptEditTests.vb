@@ -2,9 +2,12 @@ Public Class ScriptEditTests
     Implements IDisposable
     ' Character 1's first event, loaded afresh from the given script with its first label shown,
     ' on its own tab so that the buttons can be pressed.
+    Private ShownTab As TabPage
+
     Private Function OpenEvent(ByVal script As String) As MainForm
         Dim f As MainForm = Ui.StartProgram()
         Ui.Run(Sub()
+                   ShownTab = f.DesignTab.SelectedTab
                    f.DesignTab.SelectedTab = f.EventEditPage
                    f.EventEditTab.SelectedTab = f.EE_Char1Page
                    f.ps.EventScript(0)(0) = script
@@ -42,8 +45,10 @@ Public Class ScriptEditTests
         Return Ui.Run(Function() l.Items.Cast(Of String)().ToArray())
     End Function
 
+    ' The tab shown before is shown again, for tests that press buttons on it.
     Public Sub Dispose() Implements IDisposable.Dispose
         Ui.DialogAnswer = Nothing
+        If ShownTab IsNot Nothing Then Ui.Run(Sub() CType(ShownTab.Parent, TabControl).SelectedTab = ShownTab)
     End Sub
 
     <Fact>
