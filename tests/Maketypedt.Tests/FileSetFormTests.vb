@@ -47,7 +47,10 @@ Public Class FileSetFormTests
                               Return True
                           End Function
         Try
-            Ui.Run(Sub() f.TittleImgSetBtn.PerformClick())
+            Ui.Run(Sub()
+                       f.DesignTab.SelectedTab = f.TittleFormPage
+                       f.TittleImgSetBtn.PerformClick()
+                   End Sub)
         Finally
             Ui.DialogAnswer = Nothing
         End Try
