@@ -21,9 +21,9 @@ Partial Public Class MainForm
             Else
                 NewPath = FilePath
             End If
-            ' Takes the text after the last backslash or slash (Mono's file dialogs give "/" paths).
-            ' Example: "C:\img\a.png,true" gives "a.png". A path with neither is returned whole.
-            Return NewPath.Substring(NewPath.LastIndexOfAny({"\"c, "/"c}) + 1)
+            ' Takes the text after the last backslash. Example: "C:\img\a.png,true" gives "a.png".
+            ' A path with no backslash is returned whole.
+            Return NewPath.Substring(NewPath.LastIndexOf("\") + 1)
         Else
             Return FilePath
         End If

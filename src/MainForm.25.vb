@@ -356,7 +356,7 @@ Partial Public Class MainForm
         If aps.CurrentPrjFilePath <> "" Then
             Dim Fcp As Integer
             Dim DirPath As String
-            Fcp = aps.CurrentPrjFilePath.LastIndexOfAny({"\"c, "/"c})
+            Fcp = aps.CurrentPrjFilePath.LastIndexOf("\")
             DirPath = aps.CurrentPrjFilePath.Remove(Fcp)
 
             If My.Computer.FileSystem.DirectoryExists(DirPath) Then

@@ -68,7 +68,7 @@ Partial Public Class MainForm
         '改名前の自動削除対策としてフォルダが存在した場合には
         'フォルダをリネームする
         'でも上手く動かない
-        SearchIndex = Me.ProjectFilePath.LastIndexOfAny({"\"c, "/"c})
+        SearchIndex = Me.ProjectFilePath.LastIndexOf("\")
         BuildFDName = Me.ProjectFilePath.Substring(SearchIndex + 1)
         ' The game folder is named after the project file up to ".prj", so the file name must
         ' contain ".prj". For C:\Games\Quiz.prj, BuildFDName is "Quiz" and BuildFolderPath is

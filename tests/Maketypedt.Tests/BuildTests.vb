@@ -1,8 +1,8 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Build (ビルド開始) and Debug (デバッグ開始) of the game through the program's own code, on a
-''' project saved at a path as Mono's save dialog gives it ("/…/demo.prj").
+''' Build (ビルド開始) and Debug (デバッグ開始) of the game through the program's own code. Paths are
+''' given in backslash form, as the program's file dialogs keep them under Mono.
 ''' </summary>
 Public Class BuildTests
     Private Const Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
@@ -14,6 +14,10 @@ Public Class BuildTests
     Private Shared Sub CallPrivate(ByVal f As MainForm, ByVal name As String)
         GetType(MainForm).GetMethod(name, Flags).Invoke(f, Nothing)
     End Sub
+
+    Private Shared Function Win(ByVal p As String) As String
+        Return p.Replace("/", "\")
+    End Function
 
     ''' <summary>
     ''' A new project with a title image, one character with a default image, BGM and question
@@ -34,21 +38,20 @@ Public Class BuildTests
         f.ProjectDataResetting()
         With f.ps
             .GameTittle = "テストゲーム"
-            .TittleImg = Path.Combine(dir, "title.png")
+            .TittleImg = Win(Path.Combine(dir, "title.png"))
             .C_Name(0) = "アリス"
-            .DefaultImg(0) = Path.Combine(dir, "chara.png")
-            .MainBGM(0) = Path.Combine(dir, "bgm.mp3")
+            .DefaultImg(0) = Win(Path.Combine(dir, "chara.png"))
+            .MainBGM(0) = Win(Path.Combine(dir, "bgm.mp3"))
             .QuestionName(0) = "果物"
             .QuestionData(0) = """りんご"",""林檎""$$"
             .DefQuestion(0) = question
             .EventName(0) = {"オープニング", "エンディング", "ゲームオーバー", "出会い"}
             ReDim Preserve .EventScript(0)(3)
             ReDim Preserve .RouteSetting(0)(3)
-            .EventScript(0)(3) = "<label メイン>$$【グラフィック表示】//" & Path.Combine(dir, "event.png") & "$$【テキスト表示】//こんにちは$$</label メイン>$$"
+            .EventScript(0)(3) = "<label メイン>$$【グラフィック表示】//" & Win(Path.Combine(dir, "event.png")) & "$$【テキスト表示】//こんにちは$$</label メイン>$$"
             .RouteSetting(0)(3) = "<>,<>,<>,<>,<>,<>,<>,<>,<>,<>,< :メイン>"
         End With
-        Dim prj As String = Path.Combine(dir, "demo.prj")
-        GetType(MainForm).GetField("ProjectFilePath", Flags).SetValue(f, prj)
+        GetType(MainForm).GetField("ProjectFilePath", Flags).SetValue(f, Win(Path.Combine(dir, "demo.prj")))
         CallPrivate(f, "InterfaceSetting")
         CallPrivate(f, "FileBackup")
         Return dir
@@ -90,7 +93,7 @@ Public Class BuildTests
         Dim dir As String = Ui.Run(Function() MakeProject(f, "果物"))
         Ui.Run(Sub() CallPrivate(f, "Build"))
         File.Copy(Path.Combine(dir, "title.png"), Path.Combine(dir, "title2.png"))
-        f.ps.TittleImg = Path.Combine(dir, "title2.png")
+        f.ps.TittleImg = Win(Path.Combine(dir, "title2.png"))
         Ui.Messages.Clear()
         Ui.Run(Sub() CallPrivate(f, "Build"))
         Assert.Equal({"ビルドが正常に終了しました"}, Ui.Messages)
@@ -125,14 +128,14 @@ Public Class BuildTests
         Dim dialog As SaveFileDialog = Nothing
         Ui.Messages.Clear()
         Ui.Run(Sub()
-                   ' The last save under Mono left a "/" path; the save dialog is cancelled.
-                   f.aps.CurrentPrjFilePath = Path.Combine(dir, "demo.prj")
+                   ' The save dialog is cancelled.
+                   f.aps.CurrentPrjFilePath = Win(Path.Combine(dir, "demo.prj"))
                    GetType(MainForm).GetField("ProjectFilePath", Flags).SetValue(f, "Nothing")
                    CallPrivate(f, "Build")
                    dialog = f.SaveProjectFileDialog
                End Sub)
         Assert.Equal({"プロジェクトファイルの保存先を指定して下さい"}, Ui.Messages)
-        Assert.Equal(dir, dialog.InitialDirectory)
+        Assert.Equal(Win(dir), dialog.InitialDirectory)
         Assert.False(Directory.Exists(Path.Combine(dir, "Release")))
     End Sub
 End Class
