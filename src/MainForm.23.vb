@@ -659,7 +659,7 @@ Partial Public Class MainForm
             Dim tmpFlag As Boolean
             Dim tmpData As String
             Dim StrPoint As Integer
-            FileName = SaveQuestionFileDialog.FileName
+            FileName = SaveQuestionFileDialog.FileName.Replace("/", "\")
             ' Encoding.Default is the system ANSI code page, not UTF-8, so names and kana must be
             ' representable in it.
             SW = New StreamWriter(FileName, False, System.Text.Encoding.Default)

@@ -45,7 +45,7 @@ Partial Public Class MainForm
                 Me.QuestionAddBtn.Enabled = False
             End If
 
-            FilePath = OpenQuestionFileDialog.FileName
+            FilePath = OpenQuestionFileDialog.FileName.Replace("/", "\")
             ' Encoding.Default is the system ANSI code page, so restored text files must use it,
             ' unlike project files, which are read as UTF-8.
             rs = New StreamReader(FilePath, System.Text.Encoding.Default)
