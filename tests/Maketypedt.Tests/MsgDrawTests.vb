@@ -26,15 +26,42 @@ Public Class MsgDrawTests
         Return r
     End Function
 
-    ' Rows that hold a pixel of the colour.
-    Private Function Rows(ByVal px As Integer(), ByVal c As Color) As List(Of Integer)
-        Return Enumerable.Range(0, px.Length).Where(Function(i) px(i) = c.ToArgb()).Select(Function(i) i \ W).Distinct().ToList()
+    ' Rows that hold a pixel of the colour (anti-aliased text on a clear bitmap is not always
+    ' fully opaque).
+    Private Function Rows(ByVal px As Integer(), ByVal c As Color, Optional ByVal width As Integer = W) As List(Of Integer)
+        Return Enumerable.Range(0, px.Length).Where(Function(i) IsColour(px(i), c)).Select(Function(i) i \ width).Distinct().ToList()
     End Function
+
+    Private Function IsColour(ByVal argb As Integer, ByVal c As Color) As Boolean
+        Dim p As Color = Color.FromArgb(argb)
+        Return p.A >= 200 And Math.Abs(CInt(p.R) - c.R) < 12 And Math.Abs(CInt(p.G) - c.G) < 12 And Math.Abs(CInt(p.B) - c.B) < 12
+    End Function
+
+    <Fact>
+    Public Sub AnInformationMessageTypedInTheEditorIsDrawnInItsWindowOnTwoLines()
+        Dim f As MainForm = Ui.StartProgram()
+        Dim px As Integer() = Nothing, shadowPx As Integer() = Nothing, stored As String = ""
+        Ui.Run(Sub()
+                   f.InfoMsgTxt(0).Text = "一行目" & vbCrLf & "二行目"
+                   stored = f.ps.InfoMsg(0)
+                   px = Pixels(f.InfoWndPic)
+                   f.IW_ShadowOptCheck.Checked = True
+                   shadowPx = Pixels(f.InfoWndPic)
+                   f.IW_ShadowOptCheck.Checked = False
+                   f.InfoMsgTxt(0).Text = ""
+               End Sub)
+        Assert.Equal("一行目<br>二行目", stored)
+        Dim w As Integer = f.InfoWndPic.Width
+        Dim textRows = Rows(px, Color.White, w)
+        Assert.Contains(textRows, Function(y) y > textRows.Min() + f.md_InfoWnd.fnt.Height)
+        Assert.Empty(Rows(px, Color.Gray, w))
+        Assert.NotEmpty(Rows(shadowPx, Color.Gray, w))
+    End Sub
 
     <Fact>
     Public Sub DrawMsgStrDrawsTheTextInTheFontColourAndTheShadowOnlyWhenOn()
         Dim pic As New PictureBox
-        Dim px As Integer(), shadowPx As Integer()
+        Dim px As Integer() = Nothing, shadowPx As Integer() = Nothing
         Ui.Run(Sub()
                    Dim md As MsgDraw = NewWindow(pic)
                    md.DrawMsgStr("メッセージ")
@@ -53,7 +80,7 @@ Public Class MsgDrawTests
     <Fact>
     Public Sub MarkersBecomeLineBreaksAndLongLinesWrapInsideTheMargins()
         Dim pic As New PictureBox
-        Dim oneLine, brLines, wrapped As Integer()
+        Dim oneLine As Integer() = Nothing, brLines As Integer() = Nothing, wrapped As Integer() = Nothing
         Dim conv As String = ""
         Ui.Run(Sub()
                    Dim md As MsgDraw = NewWindow(pic)
@@ -69,7 +96,7 @@ Public Class MsgDrawTests
         Dim lineBottom As Integer = Rows(oneLine, Color.Red).Max()
         Assert.Contains(Rows(brLines, Color.Red), Function(y) y > lineBottom)
         Assert.Contains(Rows(wrapped, Color.Red), Function(y) y > lineBottom)
-        Dim cols = Enumerable.Range(0, wrapped.Length).Where(Function(i) wrapped(i) = Color.Red.ToArgb()).Select(Function(i) i Mod W)
+        Dim cols = Enumerable.Range(0, wrapped.Length).Where(Function(i) IsColour(wrapped(i), Color.Red)).Select(Function(i) i Mod W)
         Assert.True(cols.Max() < W - 12)
     End Sub
 
@@ -77,7 +104,7 @@ Public Class MsgDrawTests
     Public Sub DrawMsgCharTypesTheTextOutAndACancelFinishesItAtOnce()
         Dim pic As New PictureBox
         Dim md As MsgDraw = Nothing
-        Dim whole, typed, part As Integer()
+        Dim whole As Integer() = Nothing, typed, part As Integer()
         Ui.Run(Sub()
                    md = NewWindow(pic)
                    md.DrawMsgStr(md.CarriageReturnConv("勝ち<br>ました"))
