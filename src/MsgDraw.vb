@@ -14,13 +14,13 @@ Public Class MsgDraw
     Public WithEvents DrawMsgTimer As New Timer
 
     Private MsgPic As PictureBox        '描画先のピクチャーボックス
-    Private FramePic As PictureBox      'フレーム画像を保持するピクチャーボックス
+    Private FrmPic As PictureBox        'フレーム画像を保持するピクチャーボックス
     Private DrawStr As String           '文字送り中の文字列（折り返し済み）
     Private DrawPos As Integer          '文字送りで描画済みの文字数
 
     Public Sub New(ByVal pic As PictureBox, ByVal framePic As PictureBox)
         MsgPic = pic
-        Me.FramePic = framePic
+        FrmPic = framePic
         ' No caller sets the interval: one character every 50 ms.
         DrawMsgTimer.Interval = 50
     End Sub
@@ -69,7 +69,7 @@ Public Class MsgDraw
         With MsgPic
             .Image = New Bitmap(.Size.Width, .Size.Height)
             g = Graphics.FromImage(.Image)
-            g.DrawImage(FramePic.Image, 0, 0, .Width, .Height)
+            g.DrawImage(FrmPic.Image, 0, 0, .Width, .Height)
             If ShadowOpt = True Then TextRenderer.DrawText(g, s, fnt, New Point(MW_Margin + 1, MW_Margin + 1), ShadowColor, TextFormatFlags.NoPrefix)
             TextRenderer.DrawText(g, s, fnt, New Point(MW_Margin, MW_Margin), FontColor, TextFormatFlags.NoPrefix)
             g.Dispose()
