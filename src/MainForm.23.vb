@@ -142,11 +142,11 @@ Partial Public Class MainForm
     End Function
 
     Private Function ReplaceCrLf(ByVal s As String) As String
-        ' CrLf pairs become <br> first; any lone Cr or Lf left over is dropped rather than
-        ' converted.
+        ' CrLf pairs become <br> first; a lone Lf (a line break in Mono's TextBox) too, and any
+        ' lone Cr left over is dropped.
         s = s.Replace(ControlChars.CrLf, "<br>")
         s = s.Replace(ControlChars.Cr, "")
-        s = s.Replace(ControlChars.Lf, "")
+        s = s.Replace(ControlChars.Lf, "<br>")
         Return s
     End Function
 
