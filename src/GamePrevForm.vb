@@ -84,6 +84,8 @@ Public Class GamePrevForm
     Private WinVoice As String()          '入力成功時の音声ファイルパスを保持する要素数３の配列
     Private LoseMsg As String()           '入力失敗時のメッセージ用文字列を保持する要素数３の配列
     Private LoseVoice As String()         '入力失敗時の音声ファイルパスを保持する要素数３の配列
+    Protected PrevEventName As String     'イベントプレビュー（EventPrevForm）で実行するイベント名
+    Protected PrevLabel As String         'イベントプレビューで実行を開始するラベル名（ゲームプレビューではNothing）
 
     Public Sub New(ByVal _CharIndex As Int16, ByVal _EventFlag As Boolean, ByVal _ps As ProjectSetting)
 
@@ -405,8 +407,8 @@ Public Class GamePrevForm
             If ps.FacePic_UnEnabled = False Then
                 ImageCopy(FacePic, BackupFacePic)
             End If
-            'オープニングイベントの実行
-            Dim EndFlg As Boolean = EventProcessing("オープニング")
+            'オープニングイベントの実行（イベントプレビューでは指定されたイベントを指定されたラベルから実行）
+            Dim EndFlg As Boolean = EventProcessing(If(PrevEventName, "オープニング"), PrevLabel)
             ' True means the opening ended without pausing, or was missing after an error box, so
             ' the game starts at once. Otherwise the game starts when the script ends on a later
             ' click.
@@ -1532,11 +1534,11 @@ Public Class GamePrevForm
     End Sub
 
     'イベント実行時の処理
-    Private Function EventProcessing(ByVal EventName As String) As Boolean
+    Private Function EventProcessing(ByVal EventName As String, Optional ByVal StartLabel As String = Nothing) As Boolean
         ' Copies the body of the named event into ExeEventScript, picks the starting label from
-        ' the route setting and runs until the first pause. True means the event has already ended
-        ' or could not run; an error box is shown for a missing event or route. False means it is
-        ' waiting for a click or a choice.
+        ' the route setting (or takes StartLabel) and runs until the first pause. True means the
+        ' event has already ended or could not run; an error box is shown for a missing event or
+        ' route. False means it is waiting for a click or a choice.
         Dim EndFlag As Boolean = True  '終端フラグ
         ExeEventName = EventName 'イベント名の指定
         Dim AllStr, RouteStr1, RouteStr2, AdminEventStr, AdminLabelStr As String 'データ保持変数
@@ -1557,6 +1559,11 @@ Public Class GamePrevForm
         Next
         If EndFlag = False Then
             EventShowFlag = True 'イベント実行中フラグをTrue値に設定
+            ' The event preview starts at the label it was given, whatever the routes say.
+            If StartLabel IsNot Nothing Then
+                SetLinePointer(StartLabel)
+                Return ScriptProcessing()
+            End If
             ' RouteSetting holds "name//route$$" per event; the scan finds this event's route by
             ' the text before "//".
             AllStr = RouteSetting : EndFlag = False : RouteStr1 = ""
@@ -1927,6 +1934,9 @@ Public Class GamePrevForm
                 ' Every command that does not pause moves on to the next line.
                 LinePointer += 1
             Else 'Trueを返し、スクリプトを見つけられなかった場合関数外で描画を再開する為描画と次の問題検索処理を行う
+                ' The event preview has no game to go on with: it ends here, and False leaves the
+                ' callers nothing more to do.
+                If PrevLabel IsNot Nothing Then PrevExit() : Return False
                 EventShowFlag = False : Return True  'イベント実行中フラグに実行終了を表すFalseを設定
             End If
         End While
