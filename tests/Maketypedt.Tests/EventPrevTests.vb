@@ -2,7 +2,7 @@ Imports System.Drawing.Imaging
 Imports System.Reflection
 
 ''' <summary>
-''' The event tab's preview of character 1's first event, opened by its 「プレビュー」 button
+''' The event tab's preview of character 1's ending, opened by its 「プレビュー」 button
 ''' (through the route selection when the event has routes), with keys sent to the preview form.
 ''' </summary>
 Public Class EventPrevTests
@@ -46,22 +46,22 @@ Public Class EventPrevTests
     End Sub
 
     ''' <summary>
-    ''' Character 1's first event gets the script and routes; its preview button is pressed, the
-    ''' route selection (if it opens) is answered with its first route, and the preview is
-    ''' returned once it is shown.
+    ''' Character 1's ending (the opening may have no routes) gets the script and routes; its
+    ''' preview button is pressed, the route selection (if it opens) is answered with its first
+    ''' route, and the preview is returned once it is shown.
     ''' </summary>
     Private Function OpenPreview(ByVal script As String, ByVal routes As String) As EventPrevForm
         Dim f As MainForm = Ui.StartProgram()
         Dim prev As EventPrevForm = Nothing
         Ui.Run(Sub()
                    ShownTab = f.DesignTab.SelectedTab
-                   ShownRoutes = f.ps.RouteSetting(0)(0)
+                   ShownRoutes = f.ps.RouteSetting(0)(1)
                    f.DesignTab.SelectedTab = f.EventEditPage
                    f.EventEditTab.SelectedTab = f.EE_Char1Page
-                   f.ps.EventScript(0)(0) = script
-                   f.ps.RouteSetting(0)(0) = routes
-                   f.EventList(0).SelectedIndex = 1
+                   f.ps.EventScript(0)(1) = script
+                   f.ps.RouteSetting(0)(1) = routes
                    f.EventList(0).SelectedIndex = 0
+                   f.EventList(0).SelectedIndex = 1
                End Sub)
         Ui.Messages.Clear()
         Ui.DialogAnswer = Function(d)
@@ -79,18 +79,18 @@ Public Class EventPrevTests
         Return prev
     End Function
 
-    ' A preview still open is closed by Esc and the OK of 「プレビューを中断しますか？」; the tab and the
-    ' routes are put back.
+    ' A preview still open is closed by Esc and the OK of 「プレビューを中断しますか？」.
     Private Sub ClosePreview(ByVal prev As EventPrevForm)
         If prev IsNot Nothing AndAlso Ui.Run(Function() prev.Visible) Then Ui.Run(Sub() Key(prev, Keys.Escape))
         If prev IsNot Nothing Then WaitFor(Function() Not prev.Visible)
     End Sub
 
+    ' The tab and the routes shown before are put back.
     Public Sub Dispose() Implements IDisposable.Dispose
         Ui.DialogAnswer = Nothing
         Dim f As MainForm = Ui.StartProgram()
         Ui.Run(Sub()
-                   f.ps.RouteSetting(0)(0) = ShownRoutes
+                   f.ps.RouteSetting(0)(1) = ShownRoutes
                    CType(ShownTab.Parent, TabControl).SelectedTab = ShownTab
                End Sub)
     End Sub
