@@ -1529,6 +1529,7 @@ Public Class GamePrevForm
         IPW_KanaFont.Dispose()
         Life_Font.Dispose()
         MessageBox.Show("プレビュー終了", "インフォメーション", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        md_MsgWnd.DrawMsgTimer.Enabled = False
         PrevExitFlag = True
         Me.Close()
     End Sub

@@ -19,12 +19,11 @@ Public Module Ui
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>The texts of the message boxes shown while the program started.</summary>
     Public ReadOnly StartMessages As New List(Of String)
-    ''' <summary>Exceptions that the message loop caught while a test's action ran.</summary>
+    ''' <summary>Exceptions that the message loop caught since the last action reported them.</summary>
     Public ReadOnly Errors As New List(Of Exception)
 
     Public Sub Run(ByVal action As Action)
         Start()
-        Errors.Clear()
         Dim err As Exception = Nothing
         Marshal.Invoke(New MethodInvoker(Sub()
                                              Try
@@ -34,6 +33,7 @@ Public Module Ui
                                              End Try
                                          End Sub))
         If err Is Nothing AndAlso Errors.Count > 0 Then err = Errors(0)
+        Errors.Clear()
         If err IsNot Nothing Then Throw New Exception(err.ToString(), err)
     End Sub
 
@@ -101,7 +101,15 @@ Public Module Ui
                                             Watcher = New System.Windows.Forms.Timer With {.Interval = 50}
                                             Watcher.Start()
                                             Ready.Set()
-                                            Application.Run()
+                                            ' An exception that Mono does not hand to ThreadException (a timer's)
+                                            ' ends Run: it is kept for the next action, and the loop goes on.
+                                            Do
+                                                Try
+                                                    Application.Run()
+                                                Catch ex As Exception
+                                                    Errors.Add(ex)
+                                                End Try
+                                            Loop
                                         End Sub)
                 LoopThread.SetApartmentState(ApartmentState.STA)
                 LoopThread.IsBackground = True
