@@ -79,6 +79,9 @@ Public Class Crypto
     Public Shared Sub Decryption(ByVal decFilePath As String, ByVal outFolderPath As String _
         , ByVal FileName As String, ByVal key As String)
         If decFilePath <> "Nothing" Then
+            Dim fs As System.IO.FileStream = Nothing
+            Dim desSource As System.Security.Cryptography.CryptoStream = Nothing
+            Dim fso As System.IO.FileStream = Nothing
             Try
                 'Rijndaelオブジェクトの作成
                 Dim rijndael As New System.Security.Cryptography.RijndaelManaged()
@@ -89,17 +92,16 @@ Public Class Crypto
                 rijndael.IV = ResizeBytesArray(bKey, rijndael.IV.Length)
 
                 '読み込み（複号化）
-                Dim fs As System.IO.FileStream = New System.IO.FileStream( _
+                fs = New System.IO.FileStream( _
                     decFilePath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
 
                 Dim decryptor As System.Security.Cryptography.ICryptoTransform = _
                     rijndael.CreateDecryptor()
-                Dim desSource As System.Security.Cryptography.CryptoStream = _
+                desSource = _
                     New System.Security.Cryptography.CryptoStream(fs, decryptor, _
                     System.Security.Cryptography.CryptoStreamMode.Read)
 
                 '出力ファイル
-                Dim fso As System.IO.FileStream
 
                 Dim sFileName As String = FileName
                 fso = New System.IO.FileStream(outFolderPath & "\" & sFileName, _
@@ -123,6 +125,13 @@ Public Class Crypto
                 fso.Close()
             Catch ex As Exception
                 MainForm.CopyErrorFlag = True
+            Finally
+                If fso IsNot Nothing Then fso.Close()
+                Try
+                    If desSource IsNot Nothing Then desSource.Close()
+                Catch
+                End Try
+                If fs IsNot Nothing Then fs.Close()
             End Try
         End If
     End Sub
