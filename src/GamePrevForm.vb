@@ -666,10 +666,10 @@ Public Class GamePrevForm
         ' not exceed RndInt's length.
         Dim tempInt, tempIndex_1, tempIndex_2 As Integer
         '異なる乱数を生成
-        Dim v As Integer = System.Environment.TickCount + New Random().Next(10)
+        Dim v As Integer = System.Environment.TickCount + New Random().Next(1, 10)
         '別々のインスタンスを作成
         Dim r1 As New Random()
-        ' r2 is seeded with TickCount plus 0 to 9, so its sequence can differ from r1's time-based
+        ' r2 is seeded with TickCount plus 1 to 9, so its sequence can differ from r1's time-based
         ' one.
         Dim r2 As New Random(v)
         '0から最大値までの、ランダムな順序の整数を生成する
@@ -1044,7 +1044,9 @@ Public Class GamePrevForm
         Dim TempSize, BSize, ProposedSize As Size
         With InputWndPic
             .Refresh()
+            Dim OldImage As Image = .Image
             .Image = New Bitmap(.Size.Width, .Size.Height)
+            If OldImage IsNot Nothing Then OldImage.Dispose()
             Dim g As Graphics = Graphics.FromImage(.Image)
             g.DrawImage(MainForm.IPW_FramePic.Image, 0, 0, .Width, .Height)
             If ps.Kana_UnEnabled = False Then
@@ -1941,6 +1943,8 @@ Public Class GamePrevForm
                 EventShowFlag = False : Return True  'イベント実行中フラグに実行終了を表すFalseを設定
             End If
         End While
+        If PrevLabel IsNot Nothing Then PrevExit() : Return False
+        EventShowFlag = False : Return True
     End Function
 
     'ゲームプレビュー時の処理
@@ -2087,7 +2091,9 @@ Public Class GamePrevForm
             g.DrawImage(MainForm.MW_FramePic.Image, 0, 0, .Width, .Height)
             For i As Integer = 0 To SelectStr.GetLength(0) - 1
                 If ChoiceSelectNo = i And SelectBlink = True Then
-                    g.FillRectangle(New SolidBrush(MW_RectColor), SelectStrPoint(i).X, SelectStrPoint(i).Y, SelectStrSize(i).Width, SelectStrSize(i).Height) '点滅しているなら矩形を入れる
+                    Using br As New SolidBrush(MW_RectColor)
+                        g.FillRectangle(br, SelectStrPoint(i).X, SelectStrPoint(i).Y, SelectStrSize(i).Width, SelectStrSize(i).Height) '点滅しているなら矩形を入れる
+                    End Using
                 End If
                 DrawShadowText(g, SelectStr(i, 0), md_MsgWnd.fnt, New Point(SelectStrPoint(i).X + 1, SelectStrPoint(i).Y + 1), md_MsgWnd.ShadowOpt, md_MsgWnd.ShadowColor)
                 TextRenderer.DrawText(g, SelectStr(i, 0), md_MsgWnd.fnt, SelectStrPoint(i), md_MsgWnd.FontColor, TextFormatFlags.NoPrefix)
@@ -2138,7 +2144,7 @@ Public Class GamePrevForm
                         End If
                         If ExeEventName = "オープニング" Then
                             GameStartSetting()
-                        ElseIf ExeEventName = "エンディング" Then
+                        ElseIf ExeEventName = "エンディング" Or ExeEventName = "ゲームオーバー" Then
                             PrevExit()
                         Else
                             EventEndSetting()
@@ -2151,7 +2157,7 @@ Public Class GamePrevForm
                     EventShowFlag = False 'イベント実行中フラグにイベントを使用していないことを表すFalseを設定
                     If ExeEventName = "オープニング" Then
                         GameStartSetting()
-                    ElseIf ExeEventName = "エンディング" Then
+                    ElseIf ExeEventName = "エンディング" Or ExeEventName = "ゲームオーバー" Then
                         PrevExit()
                     Else
                         EventEndSetting() : PressKeyCancel = False : DrawNextQuestion()
