@@ -107,7 +107,9 @@ Public Class ImgReSettingEditForm
 
         ' Returned whether or not OK was pressed, so the caller's path takes whatever ImageSetForm
         ' holds.
-        Return fm.FilePath
+        Dim result As String = fm.FilePath
+        fm.Dispose()
+        Return result
     End Function
 
     ' ========================================================================
