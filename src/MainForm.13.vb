@@ -73,7 +73,9 @@ Partial Public Class MainForm
             SetPictureBoxSize(p1, p2, iSet.FilePath)
             PictureDraw.LoadPicture(p1, iSet.FilePath, bStyleNone)
         End If
-        Return iSet.FilePath
+        Dim ResultPath As String = iSet.FilePath
+        iSet.Dispose()
+        Return ResultPath
     End Function
     Private Function ImgFileOpen(ByVal tName As TextBox, ByVal FilePath As String) As String
         Dim iSet As ImageSetForm
@@ -83,7 +85,9 @@ Partial Public Class MainForm
         If iSet.OkBtnClickFlag = True Then
             tName.Text = GetFileName(iSet.FilePath)
         End If
-        Return iSet.FilePath
+        Dim ResultPath As String = iSet.FilePath
+        iSet.Dispose()
+        Return ResultPath
     End Function
     'サウンドファイル関連処理
     Private Function SoundFileOpen(ByVal tName As TextBox, ByVal FilePath As String, ByVal fName As String) As String
@@ -94,7 +98,9 @@ Partial Public Class MainForm
         If wSet.OkBtnClickFlag = True Then
             tName.Text = GetFileName(wSet.FilePath)
         End If
-        Return wSet.FilePath
+        Dim ResultPath As String = wSet.FilePath
+        wSet.Dispose()
+        Return ResultPath
     End Function
     'タイトル関連処理
     Private Sub MoveDraggingControl(ByVal p As PictureBox, ByVal LeftPosTxt As NumericUpDown, ByVal TopPosTxt As NumericUpDown)
@@ -106,12 +112,14 @@ Partial Public Class MainForm
         ValueMay = TopPosTxt.Maximum - p.Height
         If p.Left > ValueMax Then
             p.Left = ValueMax
-        ElseIf p.Left < 0 Then
+        End If
+        If p.Left < 0 Then
             p.Left = 0
         End If
         If p.Top > ValueMay Then
             p.Top = ValueMay
-        ElseIf p.Top < 0 Then
+        End If
+        If p.Top < 0 Then
             p.Top = 0
         End If
         LeftPosTxt.Value = p.Left
@@ -143,7 +151,10 @@ Partial Public Class MainForm
                 Dim bmp As Bitmap
                 icn = New Icon(FilePath, IconPic.Width, IconPic.Height)
                 ' The icon is requested at the preview size and then scaled to 32×32.
-                bmp = New Bitmap(icn.ToBitmap, 32, 32)
+                Dim icnBmp As Bitmap = icn.ToBitmap
+                bmp = New Bitmap(icnBmp, 32, 32)
+                icnBmp.Dispose()
+                icn.Dispose()
                 IconPic.Image = bmp
             Catch ex As Exception
                 MessageBox.Show("指定ファイルを描画できません" & vbCrLf & "ファイルが存在しないか、または破損している可能性があります" & vbCrLf & vbCrLf & "コントロール名：" & IconPic.Name & vbCrLf & "ファイルパス：" & FilePath, "描画エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
