@@ -14,7 +14,8 @@ Partial Public Class MainForm
 
         If pName.Left > MaxLeft Then
             pName.Left = MaxLeft
-        ElseIf pName.Left < 0 Then
+        End If
+        If pName.Left < 0 Then
             pName.Left = 0
         End If
 
