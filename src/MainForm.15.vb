@@ -505,6 +505,8 @@ Partial Public Class MainForm
             Else
                 g.DrawImage(TempSelectBtnPic.Image, 0, 0, .Width, .Height)
             End If
+
+            g.Dispose()
         End With
 
         With InfoWndBgPic
