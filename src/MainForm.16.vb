@@ -359,7 +359,9 @@ Partial Public Class MainForm
         ps.IW_FontStyle = IW_FontStyleCmb.SelectedIndex
 
         ' A new Font is built from the form's family and size each time the style changes.
+        Dim oldFnt As Font = md_InfoWnd.fnt
         md_InfoWnd.fnt = New Font(_FontFamily, _FontSize, ps.IW_FontStyle)
+        If oldFnt IsNot Nothing Then oldFnt.Dispose()
 
         '入力値問題無く、まだ情報ウィンドウの描画が１度も
         '実施されていない場合この段階で文字は描画されない。
@@ -655,7 +657,9 @@ Partial Public Class MainForm
         ' order: 0 Regular, 1 Bold, 2 Italic, 3 Bold plus Italic.
         ps.MW_FontStyle = MW_FontStyleCmb.SelectedIndex
 
+        Dim oldFnt As Font = md_MsgWnd.fnt
         md_MsgWnd.fnt = New Font(_FontFamily, _FontSize, ps.MW_FontStyle)
+        If oldFnt IsNot Nothing Then oldFnt.Dispose()
 
         md_MsgWnd.DrawMsgStr("メッセージを表示します。")
         For i As Integer = 0 To ps.EntryCount - 1
