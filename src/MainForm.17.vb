@@ -206,6 +206,7 @@ Partial Public Class MainForm
 
             .Refresh()
 
+            Dim oldImg As Image = .Image
             .Image = New Bitmap(.Size.Width, .Size.Height)
             g = Graphics.FromImage(.Image)
 
@@ -333,6 +334,8 @@ Partial Public Class MainForm
                 LimitBarPic(i).Location = MC_LimitBarPic.Location
                 LimitBarPic(i).Size = MC_LimitBarPic.Size
             Next
+
+            If oldImg IsNot Nothing Then oldImg.Dispose()
 
         End With
 
