@@ -223,6 +223,7 @@ Partial Public Class MainForm
         'キャラクター入力画面のピクチャーボックス
         With MC_InputWndPic
             .Refresh()
+            Dim OldImg As Image = .Image
             .Image = New Bitmap(.Size.Width, .Size.Height)  '画像インスタンス生成
 
             '描画するグラフィックの設定
@@ -317,6 +318,11 @@ Partial Public Class MainForm
                 ' shared preview image.
                 InputWndPic(i).Image = MC_InputWndPic.Image
             Next
+
+            '前回のプレヴュー画像を開放する
+            If OldImg IsNot Nothing Then
+                OldImg.Dispose()
+            End If
 
         End With
     End Sub
