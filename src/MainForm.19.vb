@@ -55,6 +55,7 @@ Partial Public Class MainForm
                     If (ResultMsg = "") Then
                         PrevForm = New GamePrevForm(CharIndex, True, ps)
                         PrevForm.ShowDialog()
+                        PrevForm.Dispose()
                     Else
                         ' Failed checks only warn, and the user may still continue into the
                         ' preview.
@@ -65,11 +66,13 @@ Partial Public Class MainForm
                         If (PrevResult = DialogResult.Yes) Then
                             PrevForm = New GamePrevForm(CharIndex, True, ps)
                             PrevForm.ShowDialog()
+                            PrevForm.Dispose()
                         End If
                     End If
                 Else
                     PrevForm = New GamePrevForm(CharIndex, False, ps)
                     PrevForm.ShowDialog()
+                    PrevForm.Dispose()
                 End If
             End If
         Else
@@ -416,6 +419,8 @@ Partial Public Class MainForm
     '画像を再描画する
     Private Sub DrawThumbnailPic()
         Dim mGra As Graphics
+        Dim OldImg As Image
+        Dim MonoImg As Image
         Dim i As Integer
         ' The grey copy is rebuilt from BlindPic at MonoBlindPic's size on each call, so
         ' MonoBlindPic must already have the intended size. The Graphics object is disposed after
@@ -423,9 +428,15 @@ Partial Public Class MainForm
         If (Thumbnail_MonoEffectCheck.Checked = True) Then
             With MonoBlindPic
                 .Refresh()
+                OldImg = .Image
                 .Image = New Bitmap(.Width, .Height)
+                If (OldImg IsNot Nothing) Then
+                    OldImg.Dispose()
+                End If
                 mGra = Graphics.FromImage(.Image)
-                mGra.DrawImage(PictureDraw.MonotoneEffect(BlindPic.Image, 0), 0, 0, .Width, .Height)
+                MonoImg = PictureDraw.MonotoneEffect(BlindPic.Image, 0)
+                mGra.DrawImage(MonoImg, 0, 0, .Width, .Height)
+                MonoImg.Dispose()
                 mGra.Dispose()
             End With
         End If
@@ -746,5 +757,6 @@ Partial Public Class MainForm
         ' The preview is modal and receives the screen scale and the current settings.
         Dim ExtraPrevForm As New ExtraPrevForm(ScreenScale, ps)
         ExtraPrevForm.ShowDialog()
+        ExtraPrevForm.Dispose()
     End Sub
 End Class
