@@ -709,7 +709,7 @@ Partial Class MainForm
         Me.Char2SelectPic.Location = New System.Drawing.Point(35, 115)
         Me.Char2SelectPic.Name = "Char2SelectPic"
         Me.Char2SelectPic.Size = New System.Drawing.Size(160, 60)
-        Me.Char2SelectPic.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.Char2SelectPic.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Char2SelectPic.TabIndex = 138
         Me.Char2SelectPic.TabStop = False
         Me.Char2SelectPic.Tag = "1"
