@@ -658,6 +658,7 @@ Partial Public Class MainForm
         If CType(EventList(CharIndex).Items(EventList(CharIndex).SelectedIndex), String) <> "オープニング" Then
             Dim RSF As New RouteSetForm(CharIndex, ps)
             RSF.ShowDialog()
+            RSF.Dispose()
         Else
             MessageBox.Show("オープニングのルート設定は出来ません", "インフォメーション", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
