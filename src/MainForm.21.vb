@@ -450,7 +450,7 @@ Partial Public Class MainForm
 
     ''' <summary>
     ''' Column 2 holds Folder\Label and must contain "\" in every row, or Remove(-1) throws. Only
-    ''' the part after the first "\" is compared. Matching cells are updated in the grid first, so
+    ''' rows of the selected event are compared. Matching cells are updated in the grid first, so
     ''' the returned string and the grid agree.
     ''' </summary>
     Private Function CheckLabelEdit_ThumbnailSetting(ByVal CharIndex As Short, ByVal BefLabelName As String, ByVal AftLabelName As String) As String
@@ -459,7 +459,7 @@ Partial Public Class MainForm
             Dim FindIndex As Integer = CType(ThumbnailList(CharIndex)(2, i).Value, String).IndexOf("\")
             Dim FolderName As String = CType(ThumbnailList(CharIndex)(2, i).Value, String).Remove(FindIndex)
             Dim TempLabelName As String = CType(ThumbnailList(CharIndex)(2, i).Value, String).Substring(FindIndex + 1)
-            If TempLabelName = BefLabelName Then
+            If FolderName = CType(EventList(CharIndex).Items(EventList(CharIndex).SelectedIndex), String) AndAlso TempLabelName = BefLabelName Then
                 ThumbnailList(CharIndex)(2, i).Value = FolderName & "\" & AftLabelName
             End If
         Next
@@ -705,7 +705,7 @@ Partial Public Class MainForm
     End Function
 
     ''' <summary>
-    ''' Compares only the part after the first "\" of column 2.
+    ''' Compares column 2 with the selected event's folder and the label name.
     ''' </summary>
     Private Function CheckLabelDel_ThumbnailSetting(ByVal CharIndex As Short, ByVal DelLabelName As String) As Boolean
         Dim CheckDelLabel As Boolean = False
@@ -713,7 +713,7 @@ Partial Public Class MainForm
             Dim FindIndex As Integer = CType(ThumbnailList(CharIndex)(2, i).Value, String).IndexOf("\")
             Dim FolderName As String = CType(ThumbnailList(CharIndex)(2, i).Value, String).Remove(FindIndex)
             Dim TempLabelName As String = CType(ThumbnailList(CharIndex)(2, i).Value, String).Substring(FindIndex + 1)
-            If TempLabelName = DelLabelName Then
+            If FolderName = CType(EventList(CharIndex).Items(EventList(CharIndex).SelectedIndex), String) AndAlso TempLabelName = DelLabelName Then
                 CheckDelLabel = True
                 Exit For
             End If
