@@ -146,7 +146,7 @@ Partial Public Class MainForm
         Dim ScriptNo As Short
         ScriptNo = CShort(ScriptAddCmb(CharIndex).SelectedIndex)
         Dim ScriptText As String
-        ScriptText = "【" & ScriptAddCmb(CharIndex).Items.Item(ScriptNo) & "】"
+        ScriptText = "【" & CStr(ScriptAddCmb(CharIndex).SelectedItem) & "】"
         Dim LineNo As Integer
         LineNo = ScriptList(CharIndex).SelectedIndex
 
@@ -911,9 +911,11 @@ Partial Public Class MainForm
         If RouteFlag = True Then
             Dim RSfrm As New RouteSelectForm(CharIndex, ps)
             RSfrm.ShowDialog()
+            RSfrm.Dispose()
         Else
             Dim EPfrm As New EventPrevForm(CharIndex, "メイン", ps)
             EPfrm.ShowDialog()
+            EPfrm.Dispose()
         End If
 
 
