@@ -120,15 +120,21 @@ Partial Public Class MainForm
         ' Encoding.Default is the system ANSI code page, not UTF-8.
         sw = New System.IO.StreamWriter(WriteFilePath + "\EventScript.dat", False, System.Text.Encoding.Default)
 
-        For index As Integer = 0 To ps.EntryCount - 1
-            If CInt(ps.EntrySetting(index).Remove(1)) > 0 Then
-                For subindex As Integer = 0 To ps.EventName(index).Length - 1
-                    ' Event blocks are named "#<1-based character number>_<event name>". For
-                    ' character index 0 and event "start" the block is "#1_start".
-                    WriteScriptLine("#" + (index + 1).ToString + "_" + ps.EventName(index)(subindex), ps.EventScript(index)(subindex), sw)
-                Next
-            End If
-        Next
+        Try
+            For index As Integer = 0 To ps.EntryCount - 1
+                If CInt(ps.EntrySetting(index).Remove(1)) > 0 Then
+                    For subindex As Integer = 0 To ps.EventName(index).Length - 1
+                        ' Event blocks are named "#<1-based character number>_<event name>". For
+                        ' character index 0 and event "start" the block is "#1_start".
+                        WriteScriptLine("#" + (index + 1).ToString + "_" + ps.EventName(index)(subindex), ps.EventScript(index)(subindex), sw)
+                    Next
+                End If
+            Next
+        Catch ex As Exception
+            sw.Close()
+            My.Computer.FileSystem.DeleteDirectory(WriteFilePath, FileIO.DeleteDirectoryOption.DeleteAllContents)
+            Throw
+        End Try
 
         ' The writer must be closed before encryption so the whole file is flushed. Encryption
         ' reads the plain file before it and the Temp folder are deleted.
@@ -325,12 +331,13 @@ Partial Public Class MainForm
         ' from MakeDebugFolder.
         Dim flag As Boolean = DebugErrorCheck()                                     'デバッグ前エラーチェック
         If flag = False Then
-            Dim debug_process As New System.Diagnostics.Process()                   '新しいプロセスを用意
-            debug_process.StartInfo.FileName = Path.GetTempPath + "\Maketype_dt_Temp\Debug\Maketype.exe"
-            debug_process.Start()                                                   'プロセス開始
-            ' Blocks the editor until the game exits, so cleanup cannot run while the game still
-            ' uses the files.
-            debug_process.WaitForExit()                                             '終了待機
+            Using debug_process As New System.Diagnostics.Process()                 '新しいプロセスを用意
+                debug_process.StartInfo.FileName = Path.GetTempPath + "\Maketype_dt_Temp\Debug\Maketype.exe"
+                debug_process.Start()                                               'プロセス開始
+                ' Blocks the editor until the game exits, so cleanup cannot run while the game still
+                ' uses the files.
+                debug_process.WaitForExit()                                         '終了待機
+            End Using
             MessageBox.Show("デバッグ終了", "インフォメーション", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' Cleanup failures are swallowed so a locked file does not interrupt the editor after
             ' the run.
