@@ -224,11 +224,11 @@ Public Class MakeRoman
                     ' 全角数字・英字を半角に変換する
                     '------------------------------------------------------------------
                 ElseIf (s >= "０" And s <= "９") Or (s >= "ａ" And s <= "ｚ") Then
-                    ' With AlphaOpt set, the character is taken from the unconverted input, so its
-                    ' original case survives. Otherwise the case follows RomanStyle.
+                    ' With AlphaOpt set, the character is taken from the input converted without
+                    ' lowercasing, so its original case survives. Otherwise the case follows RomanStyle.
                     If MainForm.ps.AlphaOpt = True Then
                         ' 入力された文字をそのまま半角に変換する
-                        Roman(i) &= StrConv(Kana(i).Substring(j, 1), VbStrConv.Narrow, 0)
+                        Roman(i) &= StrConv(StrConv(Kana(i), VbStrConv.Hiragana Or VbStrConv.Wide, 0).Substring(j, 1), VbStrConv.Narrow, 0)
                     Else
                         ' 半角に変換し、大文字小文字を設定に合わせる
                         Roman(i) &= RomanStrConv(StrConv(s, vbNarrow, 0))
