@@ -218,6 +218,7 @@ Public Class RouteSetForm
             If OSInfo.Version.Major >= 6 Then
                 Dim ErrMsgFrm As ErrMessageForm = New ErrMessageForm(ErrMsg & "はリストに登録されていません")
                 ErrMsgFrm.ShowDialog()
+                ErrMsgFrm.Dispose()
             Else
                 MessageBox.Show(ErrMsg & "はリストに登録されていません", "警告", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
@@ -256,6 +257,7 @@ Public Class RouteSetForm
             If OSInfo.Version.Major >= 6 Then
                 Dim ErrMsgFrm2 As ErrMessageForm = New ErrMessageForm(ErrMsg & "はリストに登録されていません")
                 ErrMsgFrm2.ShowDialog()
+                ErrMsgFrm2.Dispose()
             Else
                 MessageBox.Show(ErrMsg & "はリストに登録されていません", "警告", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
