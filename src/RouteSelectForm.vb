@@ -63,6 +63,7 @@ Public Class RouteSelectForm
 
         Dim EventPrevWindow As New EventPrevForm(CharIndex, DestLabelName(Selected_Index), ps)
         EventPrevWindow.ShowDialog()
+        EventPrevWindow.Dispose()
         Me.Close()
     End Sub
 
