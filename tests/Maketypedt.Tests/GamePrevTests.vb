@@ -168,4 +168,27 @@ Public Class GamePrevTests
             ClosePreview(prev)
         End Try
     End Sub
+    <Fact>
+    Public Sub AChoiceInTheGameOverLeadsToTheEndOfThePreview()
+        ' A miss takes the whole time of the one word, and the word the player's three points of life.
+        Dim prev As GamePrevForm = OpenPreview("""いぬ"",""犬""$$", True,
+            Sub(ps)
+                ps.P_Life = 3 : ps.TypeMissSubTime(0) = 3000
+                ps.EventScript(0)(2) = "<label メイン>$$【選択肢表示】//<""はい"":L1>,<""いいえ"":L2>$$</label メイン>$$" &
+                                       "<label L1>$$</label L1>$$<label L2>$$</label L2>$$"
+            End Sub)
+        Try
+            WaitFor(Function() CBool(Value(prev, "InputState")))
+            Ui.Run(Sub() Type(prev, "z"))
+            WaitFor(Function() CBool(Value(prev, "SelectFlag")))
+            Assert.Equal("ゲームオーバー", Ui.Run(Function() CStr(Value(prev, "ExeEventName"))))
+            Ui.Run(Sub()
+                       Key(prev, Keys.Down) : Key(prev, Keys.Enter)
+                   End Sub)
+            WaitFor(Function() Not prev.Visible)
+            Assert.Equal({"プレビュー時にイベントを実行しますか？", "プレビュー終了"}, Ui.Messages)
+        Finally
+            ClosePreview(prev)
+        End Try
+    End Sub
 End Class

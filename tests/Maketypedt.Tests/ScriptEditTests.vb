@@ -92,6 +92,44 @@ Public Class ScriptEditTests
     End Sub
 
     <Fact>
+    Public Sub RenameChangesTheAlbumEntriesOfItsOwnEventOnly()
+        Dim f As MainForm = OpenEvent("<label メイン>$$</label メイン>$$<label 分岐>$$</label 分岐>$$")
+        Dim load As Reflection.MethodInfo = GetType(MainForm).GetMethod("LoadThumbnailSetting", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Ui.Run(Sub()
+                   f.ps.ThumbnailSetting(0) = "<a.png :オープニング\分岐>,<b.png :エンディング\分岐>"
+                   load.Invoke(f, {CShort(0)})
+               End Sub)
+        Answer(Of LabelNameEditForm)(Sub(d)
+                                         d.LabelNameTxt.Text = "枝"
+                                         d.OkBtn.PerformClick()
+                                     End Sub)
+        Try
+            Ui.Run(Sub() f.LabelList(0).SelectedIndex = 1)
+            Press(f.LabelEditBtn(0))
+            Assert.Equal({"メイン", "枝"}, Lines(f.LabelList(0)))
+            Assert.Equal("<a.png :オープニング\枝>,<b.png :エンディング\分岐>", f.ps.ThumbnailSetting(0))
+        Finally
+            Ui.Run(Sub()
+                       f.ps.ThumbnailSetting(0) = ""
+                       load.Invoke(f, {CShort(0)})
+                   End Sub)
+        End Try
+    End Sub
+
+    ' A code typed into the box, or none chosen, is not in its list.
+    <Fact>
+    Public Sub AddWithoutAChosenCodeAsksForOne()
+        Dim f As MainForm = OpenEvent("<label メイン>$$</label メイン>$$")
+        Ui.Run(Sub()
+                   f.ScriptAddCmb(0).SelectedIndex = -1
+                   f.ScriptAddCmb(0).Text = "テキスト"
+               End Sub)
+        Press(f.ScriptAddBtn(0))
+        Assert.Equal({"イベント（命令）コードを選択して下さい"}, Ui.Messages)
+        Assert.Empty(Lines(f.ScriptList(0)))
+    End Sub
+
+    <Fact>
     Public Sub TextLineKeepsItsLineBreaksAsBrAndRefusesDollars()
         Dim f As MainForm = OpenEvent("<label メイン>$$</label メイン>$$")
         Answer(Of TextEditForm)(Sub(d)
