@@ -59,26 +59,26 @@ Partial Public Class MainForm
                         ScriptList(CharIndex).Items.Add(Command & "//" & GetFileName(TempScrptLine, True))
                     End If
                 ElseIf Command = "【立ち絵表示】" Then
-                    Dim Unimportant As String
+                    Dim StandPos As String
                     Dim Side() As String = {"", ",中央", ",左", ",右"}
                     Dim SidePos As Integer
                     ScriptSubList(CharIndex).Items.Add(TempScrptLine)
                     TempScrptLine = TempScrptLine.Substring(SeparatorIndex + 2)
-                    Unimportant = ""
+                    StandPos = ""
                     ' The last comma field is a position code: "0", "1" and "2" map to Side(1) to
                     ' Side(3), and any other value gets no suffix. It is cut off before
                     ' GetFileName so only the path is shortened.
                     SidePos = TempScrptLine.LastIndexOf(",")
                     Select Case TempScrptLine.Substring(SidePos + 1)
                         Case "0"
-                            Unimportant = Side(1)
+                            StandPos = Side(1)
                         Case "1"
-                            Unimportant = Side(2)
+                            StandPos = Side(2)
                         Case "2"
-                            Unimportant = Side(3)
+                            StandPos = Side(3)
                     End Select
                     TempScrptLine = TempScrptLine.Remove(SidePos)
-                    ScriptList(CharIndex).Items.Add(Command & "//" & GetFileName(TempScrptLine, True) & Unimportant)
+                    ScriptList(CharIndex).Items.Add(Command & "//" & GetFileName(TempScrptLine, True) & StandPos)
                 ElseIf Command = "【立ち絵削除】" Then
                     Dim Side() As String = {"中央", "左", "右"}
                     ScriptSubList(CharIndex).Items.Add(TempScrptLine)

@@ -71,8 +71,8 @@ Partial Public Class MainForm
             Dim SearchPoint As Integer
             ' Tags are matched together with the trailing "$$", and the names come from the label
             ' list, so the list order must mirror the order of the blocks in the script.
-            Dim qqq As String = "<label " & LabelList(CharIndex).Items.Item(LineNo) & ">" & "$$"
-            SearchPoint = EventStory.IndexOf(qqq)
+            Dim LabelLine As String = "<label " & LabelList(CharIndex).Items.Item(LineNo) & ">" & "$$"
+            SearchPoint = EventStory.IndexOf(LabelLine)
 
             Dim FirstView As String
             ' The text before the moving block is kept aside. The block and its closing tag are
@@ -279,7 +279,7 @@ Partial Public Class MainForm
     Private Sub SetScriptLine(ByVal CharIndex As Short, ByVal EventCode As String, ByVal LineNo As Integer, ByVal eMode As Short, Optional ByVal FilePath As String = "")
 
         Dim FileName As String = ""
-        Dim CenterPoint As String = ""
+        Dim StandPos As String = ""
 
 
         'テキスト表示用コードかの判定
@@ -290,26 +290,26 @@ Partial Public Class MainForm
 
         ElseIf EventCode = "【立ち絵表示】" Then
 
-            Dim MaxCenterPoint As Integer
+            Dim SidePos As Integer
             ' The position code is the text after the last comma, so commas inside the path are
             ' kept. Example: "C:\img\a,b.png,1" gives the path "C:\img\a,b.png" and ",左".
-            MaxCenterPoint = FilePath.LastIndexOf(",")
+            SidePos = FilePath.LastIndexOf(",")
 
-            Dim zzz As String
-            zzz = FilePath.Substring(MaxCenterPoint + 1)
+            Dim SideCode As String
+            SideCode = FilePath.Substring(SidePos + 1)
 
-            If zzz = "0" Then
-                CenterPoint = ",中央"
+            If SideCode = "0" Then
+                StandPos = ",中央"
 
-            ElseIf zzz = "1" Then
-                CenterPoint = ",左"
+            ElseIf SideCode = "1" Then
+                StandPos = ",左"
 
-            ElseIf zzz = "2" Then
-                CenterPoint = ",右"
+            ElseIf SideCode = "2" Then
+                StandPos = ",右"
 
             End If
 
-            FileName = GetFileName(FilePath.Remove(MaxCenterPoint), True)
+            FileName = GetFileName(FilePath.Remove(SidePos), True)
 
 
         ElseIf EventCode = "【立ち絵削除】" Then
@@ -319,13 +319,13 @@ Partial Public Class MainForm
             Select Case FilePath
 
                 Case "0"
-                    CenterPoint = "中央"
+                    StandPos = "中央"
 
                 Case "1"
-                    CenterPoint = "左"
+                    StandPos = "左"
 
                 Case "2"
-                    CenterPoint = "右"
+                    StandPos = "右"
 
             End Select
 
@@ -345,13 +345,13 @@ Partial Public Class MainForm
             ' selected line.
             If LineNo = -1 Then
 
-                ScriptList(CharIndex).Items.Add(MakeScriptLine(EventCode, FileName, CenterPoint))
+                ScriptList(CharIndex).Items.Add(MakeScriptLine(EventCode, FileName, StandPos))
                 ScriptSubList(CharIndex).Items.Add(EventCode & "//" & FilePath)
                 ScriptList(CharIndex).SelectedIndex = ScriptList(CharIndex).Items.Count - 1
 
             Else
 
-                ScriptList(CharIndex).Items.Insert(LineNo + 1, MakeScriptLine(EventCode, FileName, CenterPoint))
+                ScriptList(CharIndex).Items.Insert(LineNo + 1, MakeScriptLine(EventCode, FileName, StandPos))
                 ScriptSubList(CharIndex).Items.Insert(LineNo + 1, EventCode & "//" & FilePath)
                 ScriptList(CharIndex).SelectedIndex = LineNo + 1
 
@@ -361,7 +361,7 @@ Partial Public Class MainForm
 
             ScriptList(CharIndex).Items.RemoveAt(LineNo)
             ScriptSubList(CharIndex).Items.RemoveAt(LineNo)
-            ScriptList(CharIndex).Items.Insert(LineNo, MakeScriptLine(EventCode, FileName, CenterPoint))
+            ScriptList(CharIndex).Items.Insert(LineNo, MakeScriptLine(EventCode, FileName, StandPos))
             ScriptSubList(CharIndex).Items.Insert(LineNo, EventCode & "//" & FilePath)
             ScriptList(CharIndex).SelectedIndex = LineNo
 
@@ -531,23 +531,23 @@ Partial Public Class MainForm
 
         ElseIf eMode = 1 Then
 
-            Dim zzz, xxx As String
-            xxx = CType(ScriptSubList(CharIndex).Items.Item(LineNo), String)
+            Dim ImgPaths, ScriptLine As String
+            ScriptLine = CType(ScriptSubList(CharIndex).Items.Item(LineNo), String)
             Dim SearchPoint As Integer
-            SearchPoint = xxx.IndexOf("//<メイン:")
+            SearchPoint = ScriptLine.IndexOf("//<メイン:")
 
             ' "//<メイン:" is 7 characters, so this skips to the main image path, and the Remove
             ' below drops the final ">". Example: "【標準グラフィック】//<メイン:a.png>,<フェイス:b.png>" gives
             ' "a.png>,<フェイス:b.png", which splits into "a.png" and "b.png".
-            zzz = xxx.Substring(SearchPoint + 7)
-            zzz = zzz.Remove(zzz.Length - 1)
+            ImgPaths = ScriptLine.Substring(SearchPoint + 7)
+            ImgPaths = ImgPaths.Remove(ImgPaths.Length - 1)
 
-            SearchPoint = zzz.IndexOf(">,<フェイス:")
+            SearchPoint = ImgPaths.IndexOf(">,<フェイス:")
 
-            IRfrm.MainImgFilePath = zzz.Remove(SearchPoint)
+            IRfrm.MainImgFilePath = ImgPaths.Remove(SearchPoint)
             ' ">,<フェイス:" is 8 characters. The offsets 7 and 8 are tied to the literal text written
             ' below, so both must change together.
-            IRfrm.FaceImgFilePath = zzz.Substring(SearchPoint + 8)
+            IRfrm.FaceImgFilePath = ImgPaths.Substring(SearchPoint + 8)
 
         End If
 
@@ -608,32 +608,32 @@ Partial Public Class MainForm
 
         ElseIf eMode = 1 Then
 
-            Dim zzz As String
-            zzz = CType(ScriptSubList(CharIndex).Items.Item(LineNo), String)
+            Dim ScriptValue As String
+            ScriptValue = CType(ScriptSubList(CharIndex).Items.Item(LineNo), String)
             Dim SearchPoint As Integer
-            SearchPoint = zzz.IndexOf("//<問題 :""")
+            SearchPoint = ScriptValue.IndexOf("//<問題 :""")
 
             ' "//<問題 :""" is 8 characters, since the doubled quote is one character. The Remove
             ' drops the trailing "ms>".
-            zzz = zzz.Substring(SearchPoint + 8)
-            zzz = zzz.Remove(zzz.Length - 3)
+            ScriptValue = ScriptValue.Substring(SearchPoint + 8)
+            ScriptValue = ScriptValue.Remove(ScriptValue.Length - 3)
 
             ' Example: question "abc", 500 and 1000 leave abc">,<タイプミス時の減タイム
             ' :500ms>,<入力制限時間（一文字当たり） :1000, which splits into "abc", 500 and 1000. The question
             ' is cut at the first occurrence of this separator.
-            SearchPoint = zzz.IndexOf(""">,<タイプミス時の減タイム :")
+            SearchPoint = ScriptValue.IndexOf(""">,<タイプミス時の減タイム :")
 
-            LRfrm.QuestionName = zzz.Remove(SearchPoint)
+            LRfrm.QuestionName = ScriptValue.Remove(SearchPoint)
 
             ' The separator searched above is 17 characters long; the one searched next is 21.
-            zzz = zzz.Substring(SearchPoint + 17)
+            ScriptValue = ScriptValue.Substring(SearchPoint + 17)
 
-            SearchPoint = zzz.IndexOf("ms>,<入力制限時間（一文字当たり） :")
+            SearchPoint = ScriptValue.IndexOf("ms>,<入力制限時間（一文字当たり） :")
 
             ' CInt raises InvalidCastException if the stored text between the markers is not a
             ' number.
-            LRfrm.TypeMissSubTime = CInt(zzz.Remove(SearchPoint))
-            LRfrm.InputLimitTime = CInt(zzz.Substring(SearchPoint + 21))
+            LRfrm.TypeMissSubTime = CInt(ScriptValue.Remove(SearchPoint))
+            LRfrm.InputLimitTime = CInt(ScriptValue.Substring(SearchPoint + 21))
 
         End If
 
@@ -790,12 +790,12 @@ Partial Public Class MainForm
         Dim CharIndex As Short
         CharIndex = CType(CType(sender, Button).Tag, Short)
 
-        Dim xxx As DialogResult
+        Dim Confirm As DialogResult
 
-        xxx = MessageBox.Show("表示されているイベントのスクリプトを一括削除しますか？", "インフォメーション", MessageBoxButtons.OKCancel, MessageBoxIcon.Question)
+        Confirm = MessageBox.Show("表示されているイベントのスクリプトを一括削除しますか？", "インフォメーション", MessageBoxButtons.OKCancel, MessageBoxIcon.Question)
 
         ' Both lists are cleared only on OK, and the cleared state is saved at once.
-        If xxx = DialogResult.OK Then
+        If Confirm = DialogResult.OK Then
             ScriptList(CharIndex).Items.Clear()
             ScriptSubList(CharIndex).Items.Clear()
             Call SaveScript(CharIndex)
@@ -888,15 +888,15 @@ Partial Public Class MainForm
         ' RouteFlag still False.
         While endFlg = False
 
-            Dim zzz As Integer = RouteString.IndexOf(">,<")
+            Dim SeparatorIndex As Integer = RouteString.IndexOf(">,<")
 
-            If zzz > -1 Then
+            If SeparatorIndex > -1 Then
 
-                If RouteString.Remove(zzz) <> "" Then
+                If RouteString.Remove(SeparatorIndex) <> "" Then
                     RouteFlag = True
                     endFlg = True
                 Else
-                    RouteString = RouteString.Substring(zzz + 3)
+                    RouteString = RouteString.Substring(SeparatorIndex + 3)
                 End If
             Else
 
@@ -953,17 +953,17 @@ Partial Public Class MainForm
 
         If eMode = 1 Then
 
-            Dim zzz As String
-            zzz = CType(ScriptSubList(CharIndex).Items.Item(LineNo), String)
+            Dim ScriptValue As String
+            ScriptValue = CType(ScriptSubList(CharIndex).Items.Item(LineNo), String)
             Dim SearchPoint As Integer
-            SearchPoint = zzz.IndexOf("//")
+            SearchPoint = ScriptValue.IndexOf("//")
 
             ' Skips "//" plus <" (4 characters) and drops the final ">". The boxes are separated by
             ' >,<" and each is message":voice, as GamePrevForm.MsgReSetting reads them. Example:
             ' <"a":x.wav>,<"b":Nothing>,<"":Nothing> gives "a" with x.wav, "b" and "".
-            zzz = zzz.Substring(SearchPoint + 4)
-            zzz = zzz.Remove(zzz.Length - 1)
-            Dim Box() As String = zzz.Split(New String() {">,<"""}, StringSplitOptions.None)
+            ScriptValue = ScriptValue.Substring(SearchPoint + 4)
+            ScriptValue = ScriptValue.Remove(ScriptValue.Length - 1)
+            Dim Box() As String = ScriptValue.Split(New String() {">,<"""}, StringSplitOptions.None)
 
             For i As Integer = 0 To Math.Min(Box.Length, 3) - 1
                 SearchPoint = Box(i).IndexOf(""":")

@@ -217,11 +217,11 @@ Partial Public Class MainForm
 
         '対話イベントイベントスクリプトから参照されているファイルの存在チェック
 
-        Dim tex As Boolean = False
+        Dim EndFlag As Boolean = False
         Dim cp As Integer
         Dim NStr As String = ""
 
-        Do Until tex = True
+        Do Until EndFlag = True
             cp = ScriptLine.IndexOf("$$")
             If cp > -1 Then
                 Dim StringParam As String = ScriptLine.Remove(cp)
@@ -259,34 +259,34 @@ Partial Public Class MainForm
                         ExistsRefFile(FacePath, BackupFolderPath, eFlag, eMsg)
                         NStr = NStr & Func & "//<メイン:" & BodyPath & ">,<フェイス:" & FacePath & ">$$"
                     ElseIf Func = "【入力成功時メッセージ】" Or Func = "【入力失敗時メッセージ】" Then
-                        Dim wex As Boolean = False
+                        Dim EntryEndFlag As Boolean = False
                         Dim MNStr As String
-                        Dim ForMusePath As String
-                        Dim FromMuseName As String
-                        Dim FromMusePath As String
+                        Dim MsgEntry As String
+                        Dim MsgText As String
+                        Dim VoicePath As String
                         MNStr = Func & "//<"""
                         ' Param has the form <"name":path>,<"name":path>. Substring(2) drops the
                         ' leading <" and the next line drops the closing >. Entries are split on
                         ' >,<" (4 characters), and each entry at ": (2 characters).
                         Param = Param.Substring(2)
                         Param = Param.Remove(Param.Length - 1)
-                        Do Until wex = True
+                        Do Until EntryEndFlag = True
                             FunctionCutCount = Param.IndexOf(">,<""")
                             If FunctionCutCount > -1 Then
-                                ForMusePath = Param.Remove(FunctionCutCount)
+                                MsgEntry = Param.Remove(FunctionCutCount)
                                 Param = Param.Substring(FunctionCutCount + 4)
-                                FunctionCutCount = ForMusePath.IndexOf(""":")
-                                FromMuseName = ForMusePath.Remove(FunctionCutCount)
-                                FromMusePath = ForMusePath.Substring(FunctionCutCount + 2)
-                                ExistsRefFile(FromMusePath, BackupFolderPath, eFlag, eMsg)
-                                MNStr = MNStr & FromMuseName & """" & ":" & FromMusePath & ">,<" & """"
+                                FunctionCutCount = MsgEntry.IndexOf(""":")
+                                MsgText = MsgEntry.Remove(FunctionCutCount)
+                                VoicePath = MsgEntry.Substring(FunctionCutCount + 2)
+                                ExistsRefFile(VoicePath, BackupFolderPath, eFlag, eMsg)
+                                MNStr = MNStr & MsgText & """" & ":" & VoicePath & ">,<" & """"
                             Else
                                 FunctionCutCount = Param.IndexOf(""":")
-                                FromMuseName = Param.Remove(FunctionCutCount)
-                                FromMusePath = Param.Substring(FunctionCutCount + 2)
-                                ExistsRefFile(FromMusePath, BackupFolderPath, eFlag, eMsg)
-                                MNStr = MNStr & FromMuseName & """" & ":" & FromMusePath & ">$$"
-                                wex = True
+                                MsgText = Param.Remove(FunctionCutCount)
+                                VoicePath = Param.Substring(FunctionCutCount + 2)
+                                ExistsRefFile(VoicePath, BackupFolderPath, eFlag, eMsg)
+                                MNStr = MNStr & MsgText & """" & ":" & VoicePath & ">$$"
+                                EntryEndFlag = True
                             End If
                         Loop
                         NStr = NStr & MNStr
@@ -298,7 +298,7 @@ Partial Public Class MainForm
                 End If
                 ScriptLine = ScriptLine.Substring(cp + 2)
             ElseIf cp = -1 Then
-                tex = True
+                EndFlag = True
             End If
         Loop
 
@@ -535,10 +535,10 @@ Partial Public Class MainForm
     ''' Parses the same command formats as ExistsScriptFile; a format change has to be made in both.
     ''' </summary>
     Private Sub ScriptFileBackup(ByVal ScriptLine As String, ByVal TempFolderPath As String)
-        Dim tex As Boolean = False
+        Dim EndFlag As Boolean = False
         Dim cp As Integer
 
-        Do Until tex = True
+        Do Until EndFlag = True
             cp = ScriptLine.IndexOf("$$")
             If cp > -1 Then
                 Dim StringParam As String = ScriptLine.Remove(cp)
@@ -562,28 +562,28 @@ Partial Public Class MainForm
                         CopyFile(Param.Remove(FunctionCutCount), TempFolderPath & "\" & GetFileName(Param.Remove(FunctionCutCount), True))
                         CopyFile(Param.Substring(FunctionCutCount + 8), TempFolderPath & "\" & GetFileName(Param.Substring(FunctionCutCount + 8), True))
                     ElseIf Func = "【入力成功時メッセージ】" Or Func = "【入力失敗時メッセージ】" Then
-                        Dim wex As Boolean = False
+                        Dim EntryEndFlag As Boolean = False
                         Param = Param.Substring(2)
                         Param = Param.Remove(Param.Length - 1)
-                        Do Until wex = True
+                        Do Until EntryEndFlag = True
                             FunctionCutCount = Param.IndexOf(">,<""")
                             If FunctionCutCount > -1 Then
-                                Dim ForMusePath As String
-                                ForMusePath = Param.Remove(FunctionCutCount)
+                                Dim MsgEntry As String
+                                MsgEntry = Param.Remove(FunctionCutCount)
                                 Param = Param.Substring(FunctionCutCount + 4)
-                                FunctionCutCount = ForMusePath.IndexOf(""":")
-                                CopyFile(ForMusePath.Substring(FunctionCutCount + 2), TempFolderPath & "\" & GetFileName(ForMusePath.Substring(FunctionCutCount + 2), True))
+                                FunctionCutCount = MsgEntry.IndexOf(""":")
+                                CopyFile(MsgEntry.Substring(FunctionCutCount + 2), TempFolderPath & "\" & GetFileName(MsgEntry.Substring(FunctionCutCount + 2), True))
                             Else
                                 FunctionCutCount = Param.IndexOf(""":")
                                 CopyFile(Param.Substring(FunctionCutCount + 2), TempFolderPath & "\" & GetFileName(Param.Substring(FunctionCutCount + 2), True))
-                                wex = True
+                                EntryEndFlag = True
                             End If
                         Loop
                     End If
                 End If
                 ScriptLine = ScriptLine.Substring(cp + 2)
             ElseIf cp = -1 Then
-                tex = True
+                EndFlag = True
             End If
         Loop
     End Sub
