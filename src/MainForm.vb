@@ -1,5 +1,3 @@
-Imports AltTypeLib
-
 Imports System.Xml.XPath
 Imports System.ComponentModel
 
