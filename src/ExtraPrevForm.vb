@@ -1,9 +1,9 @@
 ''' <summary>
 ''' Shows the extra (album) screen from a ProjectSetting at the editor's ScreenScale, laid out as
-''' the extra tab (SetGameFormCtrlProperty in MainForm.14.vb): the background image over the
+''' the extra tab (SetGameFormCtrlProperty in MainForm.ScreenSizeLayout.vb): the background image over the
 ''' background colour, the thumbnails nine to a page in rows of three, the page label and the
 ''' previous/next links in their colours, with ExtraBGM playing. The thumbnails are those of the
-''' registered characters in entry order, as the build writes them (MainForm.27.vb). In a preview
+''' registered characters in entry order, as the build writes them (MainForm.BuildGameSetting.vb). In a preview
 ''' no event has been seen yet, so every thumbnail still shows the blind image, grey when
 ''' Thumbnail_MonoEffect is set, as DrawThumbnailPic draws them, and no event starts from one.
 ''' </summary>

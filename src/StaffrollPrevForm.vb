@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Plays the staff roll from a ProjectSetting as the game's ending shows it: the preview image
 ''' (StaffrollPrevImg) stays for one PageTimer interval and fades to sepia (StaffrollMode 0) or to
-''' black (1); then the pages of StaffrollMsg, as ReplaceTo in MainForm.23.vb stores them (pages
+''' black (1); then the pages of StaffrollMsg, as ReplaceTo in MainForm.QuestionSets.vb stores them (pages
 ''' split at "<p>", lines at "<br>"), follow one per interval over it while StaffrollBGM plays.
 ''' </summary>
 Public Class StaffrollPrevForm

@@ -6,7 +6,7 @@ Public Class TextEditForm
 
     '外部アクセス用プロパティー
     ' The text as a 【テキスト表示】 line stores it: line breaks are written as <br>, as the other
-    ' messages of a project are stored (ReplaceCrLf in MainForm.23.vb).
+    ' messages of a project are stored (ReplaceCrLf in MainForm.QuestionSets.vb).
     Public Property WordText() As String
         Get
             Return _WordText

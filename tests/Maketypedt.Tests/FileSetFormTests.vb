@@ -1,5 +1,5 @@
 ''' <summary>
-''' ImageSetForm and SoundSetForm, made, filled and read back as their callers (MainForm.13/22,
+''' ImageSetForm and SoundSetForm, made, filled and read back as their callers (MainForm.TitleScreen and .ScriptEditing,
 ''' ImgReSettingEditForm, ThumbnailSetForm) do. The OpenFileDialog can't be driven here, so the
 ''' file is typed into the dialog's field.
 ''' </summary>
